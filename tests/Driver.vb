@@ -1,18 +1,22 @@
 ' Drives the dialogs as a person would: a step armed before the host's call runs on the next
-' dialog that opens (its own timer, so a step may arm another for a nested dialog or a message box).
+' dialog that opens, once it is active (its own timer, so a step may arm another for a nested
+' dialog or a message box).
 Module Driver
     Private failure As Exception
-    Private WithEvents watchdog As New Timer With {.Interval = 30000}
+    Private WithEvents watchdog As Timer
 
     Sub OnNextDialog(ByVal stepOnDialog As Action(Of Form))
-        watchdog.Start()
+        If watchdog Is Nothing Then
+            watchdog = New Timer With {.Interval = 30000}
+            watchdog.Start()
+        End If
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim t As New Timer With {.Interval = 100}
         Dim waited As Integer
         AddHandler t.Tick, Sub()
                                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
                                waited += 1
-                               If dlg Is Nothing AndAlso waited < 100 Then Return
+                               If waited < 100 AndAlso (dlg Is Nothing OrElse Form.ActiveForm IsNot dlg) Then Return
                                t.Stop()
                                t.Dispose()
                                Try
@@ -33,13 +37,22 @@ Module Driver
     Private Sub Fail(ByVal ex As Exception)
         If failure Is Nothing Then failure = ex
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
+            NoValidation(f)
             f.Close()
+        Next
+    End Sub
+
+    Private Sub NoValidation(ByVal c As Control)
+        c.CausesValidation = False
+        For Each child As Control In c.Controls
+            NoValidation(child)
         Next
     End Sub
 
     ' Rethrows what went wrong inside a step, once the host's call has returned.
     Sub Check()
-        watchdog.Stop()
+        watchdog.Dispose()
+        watchdog = Nothing
         Dim ex As Exception = failure
         failure = Nothing
         If ex IsNot Nothing Then Throw New Exception("step failed: " & ex.Message, ex)
@@ -51,8 +64,27 @@ Module Driver
         Return CType(found(0), T)
     End Function
 
+    ' Focuses the button first, as a mouse click does, so that the box left behind is validated.
     Sub Click(ByVal root As Control, ByVal name As String)
-        Find(Of Button)(root, name).PerformClick()
+        Dim button As Button = Find(Of Button)(root, name)
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
+    ' Types text into a box and moves on, as a person does, so that the box's Validating runs.
+    Sub Type(ByVal root As Control, ByVal name As String, ByVal text As String)
+        Dim box As Control = Find(Of Control)(root, name)
+        box.Focus()
+        box.Text = text
+        box.FindForm().SelectNextControl(box, True, True, True, True)
+    End Sub
+
+    ' Types path into the file dialog that opens next and presses Open.
+    Sub ChooseFile(ByVal path As String)
+        OnNextDialog(Sub(dlg)
+                         dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                         dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                     End Sub)
     End Sub
 
     ' Answers a message box with the given button, after checking that it opened.
