@@ -184,6 +184,7 @@ Partial Class FormProject
 		Me.TabFile.Controls.Add(Me.TextSoundName)
 		Me.TabFile.Controls.Add(Me.TextFirstPage)
 		Me.TabFile.Controls.Add(Me.ButDelSoundFile)
+		Me.TabFile.Controls.AddRange(New System.Windows.Forms.Control() {Me.chkLoop, Me.Label4})
 		resources.ApplyResources(Me.TabFile, "TabFile")
 		Me.TabFile.Name = "TabFile"
 		'

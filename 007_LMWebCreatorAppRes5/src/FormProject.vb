@@ -122,7 +122,7 @@ Public Class FormProject
         End If
 
         FillObject()
-        
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub TextSoundName_TextChanged() Handles TextSoundName.TextChanged

@@ -29,6 +29,24 @@ Module Host
                 result = CreateObject("LMWebCreatorKernelRes5.ComBranch").Execute(branch, lang)
                 Console.WriteLine("Execute: " & result)
                 PrintBranch(branch, "")
+            Case "project"
+                Dim project As New LMHypAppWRP5.CLMProject With {.Filename = kernel.ScnPath & "Site.scn", .FirstPageFilename = kernel.ScnPath & "Pages" & IO.Path.DirectorySeparatorChar & "Page1.pag"}
+                Dim player As LMHypAppWRP5.CLMPlayer, metatag As LMHypAppWRP5.CLMMetaTag
+                project.GetPlayer(player)
+                project.GetMetatag(metatag)
+                player.w = 640 : player.h = 480
+                result = CreateObject("LMWebCreatorAppRes5.ComProject").Execute(project, kernel, lang)
+                Console.WriteLine("Execute: " & result)
+                Console.WriteLine("FirstPageFilename=" & project.FirstPageFilename & " SoundFilename=" & project.SoundFilename & " LoopSound=" & project.LoopSound)
+                Console.WriteLine("Player w=" & player.w & " h=" & player.h & " Description=" & metatag.Description & " Keywords=" & metatag.Keywords)
+            Case "preference"
+                Dim p As New LMHypAppWRP5.CLMPreference With {.HistoryActive = -1, .HistoryElement = 4, .GridW = 10, .GridH = 10, .GridColorR = 192, .GridColorG = 192, .GridColorB = 192, .Compression = 5}
+                result = CreateObject("LMWebCreatorAppRes5.ComPreference").Execute(p, kernel, lang)
+                Console.WriteLine("Execute: " & result)
+                Console.WriteLine("HistoryActive=" & p.HistoryActive & " HistoryElement=" & p.HistoryElement & " AutoSave=" & p.AutoSave & _
+                    " GridVisible=" & p.GridVisible & " GridActive=" & p.GridActive & " Grid=" & p.GridW & "x" & p.GridH & _
+                    " GridColor=" & p.GridColorR & "," & p.GridColorG & "," & p.GridColorB & " Compression=" & p.Compression)
+                Console.WriteLine("InternetExplorer=" & p.InternetExplorer & " Netscape=" & p.Netscape & " Netscape6andMore=" & p.Netscape6andMore)
             Case Else
                 Console.WriteLine("unknown KIND: " & kind)
                 Return 2
