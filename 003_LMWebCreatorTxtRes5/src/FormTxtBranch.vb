@@ -6,7 +6,7 @@ Imports LMHypTxtWRP5
 Imports System.Resources.ResourceManager
 Imports System.Globalization.CultureInfo
 Imports System.Resources.ResXResourceWriter
-Imports LMUtilRes5.Util
+Imports LMWebCreatorKernelRes5.Util
 Imports System.Windows.Forms
 
 Public Class FormTxtBranch

@@ -29,6 +29,36 @@ Module Host
                 result = CreateObject("LMWebCreatorKernelRes5.ComBranch").Execute(branch, lang)
                 Console.WriteLine("Execute: " & result)
                 PrintBranch(branch, "")
+            Case "text", "paragraph", "tab", "textlink"
+                ' "text" places a new text, which the General tab names; the others edit a text of the page.
+                Dim txt As New LMHypTxtWRP5.CLMTxt
+                txt.SetKernel(kernel)
+                If kind <> "text" Then
+                    txt.ObjectName = "Text1"
+                    kernel.AddObject(txt)
+                End If
+                If kind = "textlink" Then
+                    Dim txtbranch As New LMHypTxtWRP5.CLMTxtBranch With {.BranchName = "Link1"}
+                    Dim branch As New CLMBranch, tooltip As New CLMToolTip
+                    branch.SetKernel(kernel)
+                    result = CreateObject("LMWebCreatorTxtRes5.ComTxtBranch").Execute(txt, txtbranch, branch, tooltip, txt.ObjectName, lang)
+                    Console.WriteLine("Execute: " & result)
+                    Dim used As Boolean, r, g, b, br, bg, bb As Integer, strike, underline, trans As Boolean
+                    txtbranch.GetDataActiveLink(used, r, g, b, strike, underline, br, bg, bb, trans)
+                    Console.WriteLine("Active link: on=" & used & " colour=" & r & "," & g & "," & b & " strike=" & strike & " underline=" & underline & " background=" & br & "," & bg & "," & bb & " transparent=" & trans)
+                    txtbranch.GetDataVisitedLink(used, r, g, b, strike, underline, br, bg, bb, trans)
+                    Console.WriteLine("Visited link: on=" & used & " colour=" & r & "," & g & "," & b & " strike=" & strike & " underline=" & underline & " background=" & br & "," & bg & "," & bb & " transparent=" & trans)
+                    PrintBranch(branch, "")
+                Else
+                    result = CreateObject("LMWebCreatorTxtRes5." & If(kind = "text", "ComClass", If(kind = "tab", "ComTab", "ComParagraph"))).Execute(txt, lang)
+                    Console.WriteLine("Execute: " & result)
+                    PrintTxt(txt)
+                End If
+            Case "highlight"
+                Dim r As Byte = 255, g As Byte = 255, b As Byte = 0, inv As Byte = 0
+                result = CreateObject("LMWebCreatorTxtRes5.ComHighLight").Execute(kernel, r, g, b, inv, lang)
+                Console.WriteLine("Execute: " & result)
+                Console.WriteLine("R=" & r & " G=" & g & " B=" & b & " Inv=" & inv)
             Case Else
                 Console.WriteLine("unknown KIND: " & kind)
                 Return 2
@@ -36,6 +66,17 @@ Module Host
         Console.WriteLine("Script:" & vbCrLf & kernel.LMScript)
         Return 0
     End Function
+
+    Sub PrintTxt(ByVal t As LMHypTxtWRP5.CLMTxt)
+        Dim r, g, b, align, left, right, first As Integer, trans As Boolean, tabs As Integer()
+        t.GetDocumentBackgroundColor(r, g, b, trans)
+        t.GetParagraph(align, left, right, first)
+        t.GetTabStops(tabs)
+        Console.WriteLine("ObjectName=" & t.ObjectName & " x=" & t.x & " y=" & t.y & " w=" & t.w & " h=" & t.h)
+        Console.WriteLine("Margins top=" & t.margetop & " bottom=" & t.margebottom & " left=" & t.margeleft & " right=" & t.margeright & _
+            " ShowTabRuler=" & t.ShowTabRuler & " Background=" & r & "," & g & "," & b & " transparent=" & trans)
+        Console.WriteLine("Paragraph align=" & align & " left=" & left & " right=" & right & " first line=" & first & " Tab stops=" & String.Join(",", tabs))
+    End Sub
 
     Sub PrintBranch(ByVal b As CLMBranch, ByVal indent As String)
         Console.WriteLine(indent & "LinkTo=" & b.LinkTo & " Parameter=" & b.Parameter & " CmdShow=" & b.CmdShow & _

@@ -127,6 +127,13 @@ Namespace LMHypKernelWrp5
             Loop While File.Exists(path)
             Return 1
         End Function
+
+        ' Where a new object of size w x h goes: the middle of the page.
+        Public Sub GetDefaultPosition(ByRef x As Long, ByRef y As Long, ByVal w As Integer, ByVal h As Integer)
+            Dim page As CLMObject = m_objects.FirstOrDefault()
+            x = If(page Is Nothing, 0, Math.Max(0, (page.w - w) \ 2))
+            y = If(page Is Nothing, 0, Math.Max(0, (page.h - h) \ 2))
+        End Sub
     End Class
 
     Public Class CLMKernel
