@@ -55,6 +55,12 @@ Module Driver
         Find(Of Button)(root, name).PerformClick()
     End Sub
 
+    ' Picks a file in Mono's file dialog: types its path into the file name box and presses Open.
+    Sub ChooseFile(ByVal dlg As Form, ByVal file As String)
+        dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+    End Sub
+
     ' Answers a message box with the given button, after checking that it opened.
     Sub AnswerMessage(ByVal result As DialogResult)
         OnNextDialog(Sub(box) box.DialogResult = result)

@@ -92,14 +92,15 @@ Public Class FormImage
         chkKeepAspect.Checked = CType(m_img, LMHypImageWRP5.ILMImage).IsAspectRatio
         ' A compression of 0 means the image uses the global rate. The control shows that rate but
         ' stays disabled.
+        ' The radio is set first: setting the value writes the rate back as the checked radio says.
         If CType(m_img, LMHypImageWRP5.ILMImage).Compression = 0 Then
+            radPreference.Checked = True
             CType(m_img, LMHypImageWRP5.ILMImage).GetGlobalCompression(lGlobalCompression)
             nudCompRate.Value = lGlobalCompression
             nudCompRate.Enabled = False
-            radPreference.Checked = True
         Else
-            nudCompRate.Value = CType(m_img, LMHypImageWRP5.ILMImage).Compression
             radDefineComp.Checked = True
+            nudCompRate.Value = CType(m_img, LMHypImageWRP5.ILMImage).Compression
         End If
         CType(m_img, LMHypImageWRP5.ILMImage).GetNColors(lNcolors)
         lblNcolors.Text = lNcolors

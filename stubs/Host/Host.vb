@@ -29,6 +29,27 @@ Module Host
                 result = CreateObject("LMWebCreatorKernelRes5.ComBranch").Execute(branch, lang)
                 Console.WriteLine("Execute: " & result)
                 PrintBranch(branch, "")
+            Case "image"
+                Dim img As New LMHypImageWRP5.CLMImage With {.ObjectName = "Image1", .x = 20, .y = 20, .w = 64, .h = 48}
+                img.Filename = kernel.ScnPath & "sample.png"
+                Using bmp As New Bitmap(64, 48), g As Graphics = Graphics.FromImage(bmp)
+                    g.FillEllipse(Brushes.SteelBlue, 4, 4, 56, 40)
+                    bmp.Save(img.Filename)
+                End Using
+                kernel.AddObject(img)
+                result = CreateObject("LMWebCreatorImageRes5.ComClass").Execute(img, lang)
+                Console.WriteLine("Execute: " & result)
+                Dim tip As CLMToolTip, branch As CLMBranch, l, t, r, b, red, green, blue As Integer, invisible As Boolean
+                img.GetToolTip(tip)
+                img.GetCropRgn(l, t, r, b)
+                img.GetTransColor(red, green, blue, invisible)
+                Console.WriteLine("ObjectName=" & img.ObjectName & " Filename=" & img.Filename & " x=" & img.x & " y=" & img.y & " w=" & img.w & " h=" & img.h & _
+                    " IsMaximize=" & img.IsMaximize & " IsInitialyVisible=" & img.IsInitialyVisible & " EffectAppId=" & img.EffectAppId)
+                Console.WriteLine("Compression=" & img.Compression & " IsAspectRatio=" & img.IsAspectRatio & " Rotation=" & img.Rotation & " FlipHorz=" & img.FlipHorz & _
+                    " FlipVert=" & img.FlipVert & " Crop=" & l & "," & t & "," & r & "," & b & " TransColor=" & red & "," & green & "," & blue & " Invisible=" & invisible)
+                Console.WriteLine("ToolTip=" & tip.Message & " delay=" & tip.delay & " SoundFilename=" & tip.SoundFilename)
+                img.GetBranch(0, branch)
+                PrintBranch(branch, "")
             Case Else
                 Console.WriteLine("unknown KIND: " & kind)
                 Return 2
