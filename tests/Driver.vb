@@ -8,11 +8,14 @@ Module Driver
         watchdog.Start()
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim t As New Timer With {.Interval = 100}
-        Dim waited As Integer
+        Dim waited, active As Integer
         AddHandler t.Tick, Sub()
                                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
                                waited += 1
-                               If dlg Is Nothing AndAlso waited < 100 Then Return
+                               ' The window manager activates the dialog a moment after it shows, and the dialog
+                               ' fills itself on the Activated event that follows: the step waits a tick more.
+                               If dlg IsNot Nothing AndAlso dlg Is Form.ActiveForm Then active += 1
+                               If active < 2 AndAlso waited < 100 Then Return
                                t.Stop()
                                t.Dispose()
                                Try

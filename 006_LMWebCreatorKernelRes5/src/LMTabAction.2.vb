@@ -30,6 +30,9 @@ Partial Public Class LMTabAction
         m_kernel = newKernel
         m_object = newObject
         m_tooltip = newtooltip
+        ' The delay box is validated even when the tab is never shown (Mono validates every control
+        ' when the dialog closes), so it holds the tooltip's delay from the start.
+        If Not (m_tooltip Is Nothing) Then txtDelay.Text = m_tooltip.delay
 
         m_ListEventsName = ListEventsName
         m_ListEventsDescription = ListEventsDescription

@@ -335,7 +335,7 @@ err_txtDispDelay_validating:
 
     ''' <summary>
     ''' With no kernel set, nothing is checked and the name is not stored. "Page" is refused the
-    ''' same way as a name already in use.
+    ''' same way as a name another object already uses.
     ''' </summary>
     Private Sub txtName_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtName.Validating
         If m_kernel Is Nothing Then Exit Sub
@@ -345,7 +345,7 @@ err_txtDispDelay_validating:
         ElseIf vbhelper.IsObjectNameValid(m_kernel, txtName.Text) = False Then
             MsgBox(ResMan.GetString("RES_GENERAL_BAD_JAVASCRIPT_NAME"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
             e.Cancel = True
-        ElseIf m_kernel.IsObjectNameExist(txtName.Text) = -1 Or txtName.Text = "Page" Then
+        ElseIf (m_kernel.IsObjectNameExist(txtName.Text) = -1 And txtName.Text <> m_objet.ObjectName) Or txtName.Text = "Page" Then
             MsgBox(ResMan.GetString("RES_GENERAL_BAD_NAME_EXISTS"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
             e.Cancel = True
         Else
