@@ -12,11 +12,14 @@ Module Driver
         End If
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim t As New Timer With {.Interval = 100}
-        Dim waited As Integer
+        Dim waited, active As Integer
         AddHandler t.Tick, Sub()
                                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
                                waited += 1
-                               If waited < 100 AndAlso (dlg Is Nothing OrElse Form.ActiveForm IsNot dlg) Then Return
+                               ' The window manager activates the dialog a moment after it shows, and the dialog
+                               ' fills itself on the Activated event that follows: the step waits a tick more.
+                               If dlg IsNot Nothing AndAlso dlg Is Form.ActiveForm Then active += 1
+                               If active < 2 AndAlso waited < 100 Then Return
                                t.Stop()
                                t.Dispose()
                                Try
@@ -81,10 +84,13 @@ Module Driver
 
     ' Types path into the file dialog that opens next and presses Open.
     Sub ChooseFile(ByVal path As String)
-        OnNextDialog(Sub(dlg)
-                         dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                         dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                     End Sub)
+        OnNextDialog(Sub(dlg) ChooseFile(dlg, path))
+    End Sub
+
+    ' Picks a file in Mono's file dialog: types its path into the file name box and presses Open.
+    Sub ChooseFile(ByVal dlg As Form, ByVal file As String)
+        dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
     End Sub
 
     ' Answers a message box with the given button, after checking that it opened.

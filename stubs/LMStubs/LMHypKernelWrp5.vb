@@ -129,10 +129,10 @@ Namespace LMHypKernelWrp5
         End Function
 
         ' Where a new object of size w x h goes: the middle of the page.
-        Public Sub GetDefaultPosition(ByRef x As Long, ByRef y As Long, ByVal w As Integer, ByVal h As Integer)
+        Public Sub GetDefaultPosition(ByRef x As Object, ByRef y As Object, ByVal w As Integer, ByVal h As Integer)
             Dim page As CLMObject = m_objects.FirstOrDefault()
-            x = If(page Is Nothing, 0, Math.Max(0, (page.w - w) \ 2))
-            y = If(page Is Nothing, 0, Math.Max(0, (page.h - h) \ 2))
+            x = If(page Is Nothing, 0, Math.Max((page.w - w) \ 2, 0))
+            y = If(page Is Nothing, 0, Math.Max((page.h - h) \ 2, 0))
         End Sub
     End Class
 
