@@ -4,6 +4,7 @@
 Module Driver
     Private failure As Exception
     Private WithEvents watchdog As Timer
+    Private ReadOnly armed As New List(Of Timer)
 
     Sub OnNextDialog(ByVal stepOnDialog As Action(Of Form))
         If watchdog Is Nothing Then
@@ -12,6 +13,7 @@ Module Driver
         End If
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim t As New Timer With {.Interval = 100}
+        armed.Add(t)
         Dim waited, active As Integer
         AddHandler t.Tick, Sub()
                                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
@@ -21,6 +23,7 @@ Module Driver
                                If dlg IsNot Nothing AndAlso dlg Is Form.ActiveForm Then active += 1
                                If active < 2 AndAlso waited < 100 Then Return
                                t.Stop()
+                               armed.Remove(t)
                                t.Dispose()
                                Try
                                    If dlg Is Nothing Then Throw New TimeoutException("no dialog opened")
@@ -56,6 +59,12 @@ Module Driver
     Sub Check()
         watchdog.Dispose()
         watchdog = Nothing
+        ' A step that found no dialog does not wait for the next test's.
+        If armed.Count > 0 AndAlso failure Is Nothing Then failure = New InvalidOperationException("a step's dialog never opened")
+        For Each t As Timer In armed.ToArray()
+            t.Dispose()
+        Next
+        armed.Clear()
         Dim ex As Exception = failure
         failure = Nothing
         If ex IsNot Nothing Then Throw New Exception("step failed: " & ex.Message, ex)
@@ -91,6 +100,44 @@ Module Driver
     Sub ChooseFile(ByVal dlg As Form, ByVal file As String)
         dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
         dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+    End Sub
+
+    ' Key presses reach the dialog as the X server sends a keyboard's.
+    Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11" (ByVal display As IntPtr) As IntPtr
+    Private Declare Function XKeysymToKeycode Lib "libX11" (ByVal display As IntPtr, ByVal keysym As IntPtr) As Integer
+    Private Declare Function XSendEvent Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByVal propagate As Boolean, ByVal mask As IntPtr, ByVal xevent As Long()) As Integer
+    Private Declare Function XSync Lib "libX11" (ByVal display As IntPtr, ByVal discard As Boolean) As Integer
+    Private ReadOnly display As IntPtr = XOpenDisplay(IntPtr.Zero)
+    Public Const XK_Escape As Integer = &HFF1B
+
+    ' Each key (an X keysym: a digit is its character code) is pressed and released.
+    Sub Press(ByVal dlg As Form, ByVal ParamArray keys As Integer())
+        For Each keysym As Integer In keys
+            For type As Integer = 2 To 3
+                ' An XKeyEvent in the 24 longs of an XEvent: type, window, root, then state and
+                ' keycode in one long, same_screen.
+                Dim xevent(23) As Long
+                xevent(0) = type
+                xevent(4) = dlg.Handle.ToInt64()
+                xevent(5) = XDefaultRootWindow(display).ToInt64()
+                xevent(10) = CLng(XKeysymToKeycode(display, New IntPtr(keysym))) << 32
+                xevent(11) = 1
+                XSendEvent(display, dlg.Handle, False, New IntPtr(type - 1), xevent)
+            Next
+        Next
+        XSync(display, False)
+    End Sub
+
+    ' Types text into a box key by key; the keys are handled before this returns.
+    Sub TypeKeys(ByVal dlg As Form, ByVal box As TextBox, ByVal text As String)
+        box.Focus()
+        box.SelectAll()
+        Press(dlg, text.Select(Function(c) AscW(c)).ToArray())
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Next
     End Sub
 
     ' Answers a message box with the given button, after checking that it opened.

@@ -5,6 +5,7 @@ Public Class KernelTests
     Private ReadOnly branch As New CLMBranch
 
     Public Sub New()
+        kernel.ScnPath = IO.Path.GetTempPath()
         branch.SetKernel(kernel)
     End Sub
 

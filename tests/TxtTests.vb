@@ -10,21 +10,8 @@ Public Class TxtTests
         txt.SetKernel(kernel)
     End Sub
 
-    ' The dialogs fill themselves when first activated: the step waits for that.
-    Private Shared Sub OnActiveDialog(ByVal stepOnDialog As Action(Of Form))
-        Driver.OnNextDialog(Sub(dlg)
-                                For i As Integer = 1 To 100
-                                    Application.DoEvents()
-                                    If Form.ActiveForm Is dlg Then Exit For
-                                    Threading.Thread.Sleep(20)
-                                Next
-                                Application.DoEvents()
-                                stepOnDialog(dlg)
-                            End Sub)
-    End Sub
-
     Private Function Execute(ByVal comClass As String, ByVal stepOnDialog As Action(Of Form)) As Object
-        OnActiveDialog(stepOnDialog)
+        Driver.OnNextDialog(stepOnDialog)
         Dim result As Object = CreateObject("LMWebCreatorTxtRes5." & comClass).Execute(txt, "en-US")
         Driver.Check()
         Return result
@@ -51,7 +38,7 @@ Public Class TxtTests
     End Sub
 
     Private Function HighLight(ByRef r As Byte, ByRef g As Byte, ByRef b As Byte, ByRef inv As Byte, ByVal stepOnDialog As Action(Of Form)) As Long
-        OnActiveDialog(stepOnDialog)
+        Driver.OnNextDialog(stepOnDialog)
         Dim result As Long = CreateObject("LMWebCreatorTxtRes5.ComHighLight").Execute(kernel, r, g, b, inv, "en-US")
         Driver.Check()
         Return result
@@ -157,7 +144,7 @@ Public Class TxtTests
     End Sub
 
     Private Function TextLink(ByVal txtbranch As CLMTxtBranch, ByVal branch As CLMBranch, ByVal stepOnDialog As Action(Of Form)) As Long
-        OnActiveDialog(stepOnDialog)
+        Driver.OnNextDialog(stepOnDialog)
         Dim result As Long = CreateObject("LMWebCreatorTxtRes5.ComTxtBranch").Execute(txt, txtbranch, branch, New CLMToolTip, txt.ObjectName, "en-US")
         Driver.Check()
         Return result
