@@ -2,18 +2,23 @@
 ' dialog that opens (its own timer, so a step may arm another for a nested dialog or a message box).
 Module Driver
     Private failure As Exception
+    Private ReadOnly pending As New List(Of Timer)
     Private WithEvents watchdog As New Timer With {.Interval = 30000}
 
     Sub OnNextDialog(ByVal stepOnDialog As Action(Of Form))
         watchdog.Start()
         Dim before As Form() = Application.OpenForms.Cast(Of Form)().ToArray()
         Dim t As New Timer With {.Interval = 100}
-        Dim waited As Integer
+        pending.Add(t)
+        Dim waited, activeTicks As Integer
         AddHandler t.Tick, Sub()
                                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
                                waited += 1
-                               If dlg Is Nothing AndAlso waited < 100 Then Return
-                               t.Stop()
+                               ' Forms fill themselves when activated: the window manager makes the dialog active, and its
+                               ' Activated event follows on the next turn of the message loop.
+                               activeTicks = If(dlg IsNot Nothing AndAlso Form.ActiveForm Is dlg, activeTicks + 1, 0)
+                               If (dlg Is Nothing OrElse activeTicks < 2) AndAlso waited < 100 Then Return
+                               pending.Remove(t)
                                t.Dispose()
                                Try
                                    If dlg Is Nothing Then Throw New TimeoutException("no dialog opened")
@@ -32,14 +37,18 @@ Module Driver
 
     Private Sub Fail(ByVal ex As Exception)
         If failure Is Nothing Then failure = ex
+        ' A dialog is ended by its result: Mono's Close validates every box, and a refusal keeps it open.
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
-            f.Close()
+            If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close()
         Next
     End Sub
 
     ' Rethrows what went wrong inside a step, once the host's call has returned.
     Sub Check()
         watchdog.Stop()
+        ' Steps that a failed test left armed must not act in the next one.
+        pending.ForEach(Sub(t) t.Dispose())
+        pending.Clear()
         Dim ex As Exception = failure
         failure = Nothing
         If ex IsNot Nothing Then Throw New Exception("step failed: " & ex.Message, ex)

@@ -29,6 +29,12 @@ Module Host
                 result = CreateObject("LMWebCreatorKernelRes5.ComBranch").Execute(branch, lang)
                 Console.WriteLine("Execute: " & result)
                 PrintBranch(branch, "")
+            Case "page"
+                page.Filename = kernel.ScnPath & "Pages" & IO.Path.DirectorySeparatorChar & "Page1.pag"
+                page.CaptionTitle = "Welcome"
+                result = CreateObject("LMWebCreatorPageRes5.ComClass").Execute(page, lang)
+                Console.WriteLine("Execute: " & result)
+                PrintPage(page)
             Case Else
                 Console.WriteLine("unknown KIND: " & kind)
                 Return 2
@@ -36,6 +42,18 @@ Module Host
         Console.WriteLine("Script:" & vbCrLf & kernel.LMScript)
         Return 0
     End Function
+
+    Sub PrintPage(ByVal p As LMHypPageWRP5.CLMPage)
+        Dim r, g, b As Byte, flag As Boolean
+        p.GetColor(r, g, b, flag)
+        Console.WriteLine("CaptionTitle=" & p.CaptionTitle & " Color=" & r & "," & g & "," & b & " BackgroundFile=" & p.BackgroundFile & _
+            " BorderStyle=" & p.BorderStyle & " WindowModalState=" & p.WindowModalState & " WindowMemoryState=" & p.WindowMemoryState)
+        Console.WriteLine("IsPassword=" & p.IsPassword & " Login=" & p.Login & " Password=" & p.Password & " TimeSession=" & p.TimeSession & _
+            " IsMaximize=" & p.IsMaximize & " w=" & p.w & " h=" & p.h)
+        Dim branch As CLMBranch
+        p.GetBranch(0, branch)
+        PrintBranch(branch, "")
+    End Sub
 
     Sub PrintBranch(ByVal b As CLMBranch, ByVal indent As String)
         Console.WriteLine(indent & "LinkTo=" & b.LinkTo & " Parameter=" & b.Parameter & " CmdShow=" & b.CmdShow & _
