@@ -20,7 +20,7 @@ Module Driver
                                waited += 1
                                ' The window manager activates the dialog a moment after it shows, and the dialog
                                ' fills itself on the Activated event that follows: the step waits a tick more.
-                               If dlg IsNot Nothing AndAlso dlg Is Form.ActiveForm Then active += 1
+                               active = If(dlg IsNot Nothing AndAlso Form.ActiveForm Is dlg, active + 1, 0)
                                If active < 2 AndAlso waited < 100 Then Return
                                t.Stop()
                                armed.Remove(t)
@@ -42,16 +42,9 @@ Module Driver
 
     Private Sub Fail(ByVal ex As Exception)
         If failure Is Nothing Then failure = ex
+        ' A dialog is ended by its result: Mono's Close validates every box, and a refusal keeps it open.
         For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToArray()
-            NoValidation(f)
-            f.Close()
-        Next
-    End Sub
-
-    Private Sub NoValidation(ByVal c As Control)
-        c.CausesValidation = False
-        For Each child As Control In c.Controls
-            NoValidation(child)
+            If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Close()
         Next
     End Sub
 

@@ -98,6 +98,12 @@ Module Host
                 Console.WriteLine("ToolTip=" & tip.Message & " delay=" & tip.delay & " SoundFilename=" & tip.SoundFilename)
                 img.GetBranch(0, branch)
                 PrintBranch(branch, "")
+            Case "page"
+                page.Filename = kernel.ScnPath & "Pages" & IO.Path.DirectorySeparatorChar & "Page1.pag"
+                page.CaptionTitle = "Welcome"
+                result = CreateObject("LMWebCreatorPageRes5.ComClass").Execute(page, lang)
+                Console.WriteLine("Execute: " & result)
+                PrintPage(page)
             Case Else
                 Console.WriteLine("unknown KIND: " & kind)
                 Return 2
@@ -115,6 +121,18 @@ Module Host
         Console.WriteLine("Margins top=" & t.margetop & " bottom=" & t.margebottom & " left=" & t.margeleft & " right=" & t.margeright & _
             " ShowTabRuler=" & t.ShowTabRuler & " Background=" & r & "," & g & "," & b & " transparent=" & trans)
         Console.WriteLine("Paragraph align=" & align & " left=" & left & " right=" & right & " first line=" & first & " Tab stops=" & String.Join(",", tabs))
+    End Sub
+
+    Sub PrintPage(ByVal p As LMHypPageWRP5.CLMPage)
+        Dim r, g, b As Byte, flag As Boolean
+        p.GetColor(r, g, b, flag)
+        Console.WriteLine("CaptionTitle=" & p.CaptionTitle & " Color=" & r & "," & g & "," & b & " BackgroundFile=" & p.BackgroundFile & _
+            " BorderStyle=" & p.BorderStyle & " WindowModalState=" & p.WindowModalState & " WindowMemoryState=" & p.WindowMemoryState)
+        Console.WriteLine("IsPassword=" & p.IsPassword & " Login=" & p.Login & " Password=" & p.Password & " TimeSession=" & p.TimeSession & _
+            " IsMaximize=" & p.IsMaximize & " w=" & p.w & " h=" & p.h)
+        Dim branch As CLMBranch
+        p.GetBranch(0, branch)
+        PrintBranch(branch, "")
     End Sub
 
     Sub PrintBranch(ByVal b As CLMBranch, ByVal indent As String)
