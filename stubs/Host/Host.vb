@@ -29,6 +29,13 @@ Module Host
                 result = CreateObject("LMWebCreatorKernelRes5.ComBranch").Execute(branch, lang)
                 Console.WriteLine("Execute: " & result)
                 PrintBranch(branch, "")
+            Case "sound"
+                Dim sound As New LMHypSoundWRP5.CLMSound With {.ObjectName = "Snd1"}
+                kernel.AddObject(sound)
+                result = CreateObject("LMWebCreatorSoundRes5.ComClass").Execute(sound, lang)
+                Console.WriteLine("Execute: " & result)
+                Console.WriteLine("ObjectName=" & sound.ObjectName & " Filename=" & sound.Filename & " IsInitialyVisible=" & sound.IsInitialyVisible & _
+                    " DelayApp=" & sound.DelayApp & " DelayDisp=" & sound.DelayDisp)
             Case Else
                 Console.WriteLine("unknown KIND: " & kind)
                 Return 2
