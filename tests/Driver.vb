@@ -12,11 +12,12 @@ Module Driver
         AddHandler t.Tick, Sub()
                                Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
                                waited += 1
-                               If dlg Is Nothing AndAlso waited < 100 Then Return
+                               If (dlg Is Nothing OrElse Form.ActiveForm IsNot dlg) AndAlso waited < 100 Then Return
                                t.Stop()
                                t.Dispose()
                                Try
                                    If dlg Is Nothing Then Throw New TimeoutException("no dialog opened")
+                                   Application.DoEvents()
                                    stepOnDialog(dlg)
                                Catch ex As Exception
                                    Fail(ex)
