@@ -19,13 +19,8 @@ Namespace LMHypImageWRP5
         Private m_invisible As Boolean
         Private m_crop As Rectangle
         Private m_tooltip As New CLMToolTip
-        Private m_owner As Object
         ' Bits per second of the connection the download time is given for.
         Private Const LineSpeed As Integer = 56000
-
-        Public Sub SetWindowOwner(ByVal hwnd As Object)
-            m_owner = hwnd
-        End Sub
 
         Public Sub GetToolTip(ByRef tooltip As CLMToolTip)
             tooltip = m_tooltip

@@ -152,7 +152,13 @@ Namespace LMHypKernelWrp5
         Public Property DelayDisp As Single
         Public Property IsInitialyVisible As Integer = -1
         Protected m_kernel As CLMKernel
+        Protected m_owner As Object
         Private m_branches As New List(Of CLMBranch)
+
+        ' The window that owns what the object shows while its dialog is open.
+        Public Sub SetWindowOwner(ByVal hwnd As Object)
+            m_owner = hwnd
+        End Sub
 
         Public Sub GetKernel(ByRef kernel As Object)
             kernel = m_kernel
