@@ -127,6 +127,13 @@ Namespace LMHypKernelWrp5
             Loop While File.Exists(path)
             Return 1
         End Function
+
+        ' Centres an object of w x h on the page, the scene's first object.
+        Public Sub GetDefaultPosition(ByRef x As Object, ByRef y As Object, ByVal w As Integer, ByVal h As Integer)
+            Dim page As CLMObject = m_objects.FirstOrDefault()
+            x = If(page Is Nothing, 0, Math.Max((page.w - w) \ 2, 0))
+            y = If(page Is Nothing, 0, Math.Max((page.h - h) \ 2, 0))
+        End Sub
     End Class
 
     Public Class CLMKernel
@@ -201,6 +208,7 @@ Namespace LMHypKernelWrp5
         Public Property BrowserToolBar As Integer
         Public Property BrowserStatus As Integer
         Public Property BrowserScrollBar As Integer
+        Public Property IsShowStamp As Integer
         Private m_kernel As CLMKernel
         Private m_branches As New List(Of CLMBranch)
 
