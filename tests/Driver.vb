@@ -91,7 +91,7 @@ Module Driver
 
     ' Picks a file in Mono's file dialog: types its path into the file name box and presses Open.
     Sub ChooseFile(ByVal dlg As Form, ByVal file As String)
-        dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        dlg.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
         dlg.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
     End Sub
 

@@ -5,7 +5,8 @@ Public Class KernelTests
     Private ReadOnly branch As New CLMBranch
 
     Public Sub New()
-        kernel.ScnPath = IO.Path.GetTempPath()
+        kernel.ScnPath = IO.Path.Combine(IO.Path.GetTempPath(), "LMKernelTests") & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(kernel.ScnPath & "Pages")
         branch.SetKernel(kernel)
     End Sub
 
@@ -86,7 +87,7 @@ Public Class KernelTests
 
     <Fact>
     Public Sub ProgramLinkWithParameterAndReturnCodeBranch()
-        Dim program As String = IO.Path.Combine(IO.Path.GetTempPath(), "tool.exe")
+        Dim program As String = kernel.ScnPath & "tool.exe"
         IO.File.WriteAllText(program, "")
         Driver.OnNextDialog(Sub(dlg)
                                 Driver.ChooseFile(program)
@@ -158,7 +159,7 @@ Public Class KernelTests
 
     <Fact>
     Public Sub SoundAndDelay()
-        Dim sound As String = IO.Path.Combine(IO.Path.GetTempPath(), "ring.wav")
+        Dim sound As String = kernel.ScnPath & "ring.wav"
         IO.File.WriteAllText(sound, "")
         Dim shown As String = ""
         Driver.OnNextDialog(Sub(dlg)

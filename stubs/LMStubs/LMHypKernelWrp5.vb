@@ -214,6 +214,7 @@ Namespace LMHypKernelWrp5
         Public Property BrowserToolBar As Integer
         Public Property BrowserStatus As Integer
         Public Property BrowserScrollBar As Integer
+        Public Property IsShowStamp As Integer
         Private m_kernel As CLMKernel
         Private m_branches As New List(Of CLMBranch)
 
