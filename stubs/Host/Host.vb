@@ -48,13 +48,8 @@ Module Host
                     " GridColor=" & p.GridColorR & "," & p.GridColorG & "," & p.GridColorB & " Compression=" & p.Compression)
                 Console.WriteLine("InternetExplorer=" & p.InternetExplorer & " Netscape=" & p.Netscape & " Netscape6andMore=" & p.Netscape6andMore)
             Case "text", "paragraph", "tab", "textlink"
-                ' "text" places a new text, which the General tab names; the others edit a text of the page.
-                Dim txt As New LMHypTxtWRP5.CLMTxt
-                txt.SetKernel(kernel)
-                If kind <> "text" Then
-                    txt.ObjectName = "Text1"
-                    kernel.AddObject(txt)
-                End If
+                Dim txt As New LMHypTxtWRP5.CLMTxt With {.ObjectName = "Text1"}
+                kernel.AddObject(txt)
                 If kind = "textlink" Then
                     Dim txtbranch As New LMHypTxtWRP5.CLMTxtBranch With {.BranchName = "Link1"}
                     Dim branch As New CLMBranch, tooltip As New CLMToolTip
