@@ -122,10 +122,10 @@ Module Driver
         XSync(display, False)
     End Sub
 
-    ' Types text into a box key by key; the keys are handled before this returns.
-    Sub TypeKeys(ByVal dlg As Form, ByVal box As TextBox, ByVal text As String)
+    ' Types text into a box (a text or a number box) key by key; the keys are handled before this returns.
+    Sub TypeKeys(ByVal dlg As Form, ByVal box As Object, ByVal text As String)
         box.Focus()
-        box.SelectAll()
+        box.Select(0, box.Text.Length)
         Press(dlg, text.Select(Function(c) AscW(c)).ToArray())
         For i As Integer = 1 To 5
             Application.DoEvents()

@@ -49,7 +49,7 @@ Public Class ImageTests
                                 Driver.OnNextDialog(Sub(fd) Driver.ChooseFile(fd, file))
                                 Driver.Click(dlg, "butFNSelUp")
                                 Driver.Find(Of RadioButton)(dlg, "radDefineComp").Checked = True
-                                Driver.Find(Of NumericUpDown)(dlg, "nudCompRate").Value = 60
+                                Driver.TypeKeys(dlg, Driver.Find(Of NumericUpDown)(dlg, "nudCompRate"), "60")
                                 Driver.OnNextDialog(Sub(setup)
                                                         Driver.Find(Of ComboBox)(setup, "cboRotation").SelectedItem = 90
                                                         Driver.Find(Of CheckBox)(setup, "chkFlipHorz").Checked = True

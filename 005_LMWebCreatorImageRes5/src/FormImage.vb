@@ -296,7 +296,7 @@ Public Class FormImage
     ''' make. It has no init guard, only the m_img check. With the preference radio set, it writes 0
     ''' so the image keeps following the global rate.
     ''' </summary>
-    Private Sub nudCompRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCompRate.TextChanged
+    Private Sub nudCompRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCompRate.ValueChanged
         Dim tmp As Boolean = True
         Dim l As Integer
         Dim lSize As Integer
