@@ -47,6 +47,7 @@ Public Class KernelTests
     <Fact>
     Public Sub WebLinkRefusesUnknownProtocolAndWidthOutOfRange()
         Dim stillOpen As New List(Of Boolean)
+        Dim linkShown As String = Nothing
         Driver.OnNextDialog(Sub(dlg)
                                 Driver.OnNextDialog(Sub(url)
                                                         Driver.Find(Of TextBox)(url, "txtURL").Text = "example.org"
@@ -64,10 +65,13 @@ Public Class KernelTests
                                                         Driver.Click(url, "butCancel")
                                                     End Sub)
                                 Driver.Click(dlg, "butURL")
+                                linkShown = Driver.Find(Of Control)(dlg, "txtLink").Text
                                 Driver.Click(dlg, "butCancel")
                             End Sub)
         Assert.False(Execute())
         Assert.Equal({True, True}, stillOpen)
+        ' A refused address, then Cancel, leaves the link box as it was.
+        Assert.Equal("", linkShown)
         Assert.Equal("", branch.LinkTo)
     End Sub
 

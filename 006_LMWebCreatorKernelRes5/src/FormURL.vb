@@ -96,10 +96,6 @@ Public Class FormURL
         Dim intWidth As Integer
         Dim intHeight As Integer
 
-        ' This is set before the checks, so it is already True when a check fails and the dialog
-        ' stays open. Closing does not set DialogResult to OK, so callers rely on this flag.
-        blnOkPressed = True
-
         ' Correct the format of the text entered
         If UCase(Mid(txtURL.Text, 1, 3)) = "WWW" Then
             txtURL.Text = "http://" & txtURL.Text
@@ -140,6 +136,9 @@ Public Class FormURL
                 Exit Sub
             End Try
         End If
+        ' Set once the checks have passed. Closing does not set DialogResult to OK, so callers rely
+        ' on this flag.
+        blnOkPressed = True
         ' Initialise the branch
         CType(m_branch, LMHypKernelWrp5.ILMBranch).GadgetID = 0
         CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo = txtURL.Text
