@@ -14,13 +14,6 @@ Public Class PageTests
         Return result
     End Function
 
-    ' Mono validates every box of a form when it closes (on .NET only the box that loses focus is):
-    ' the first box that refuses its value shows its message, answered here.
-    Private Sub PressOk(ByVal dlg As Form)
-        Driver.AnswerMessage(DialogResult.OK)
-        Driver.Click(dlg, "ButOk")
-    End Sub
-
     <Fact>
     Public Sub TitleBackgroundImageAndBorderWithCaption()
         kernel.ScnPath = IO.Path.Combine(IO.Path.GetTempPath(), "LMPageTests") & IO.Path.DirectorySeparatorChar
@@ -40,7 +33,7 @@ Public Class PageTests
                                                     End Sub)
                                 Driver.Click(dlg, "butFNSelUp")
                                 Driver.Find(Of RadioButton)(dlg, "RadioBorderCaption").Checked = True
-                                PressOk(dlg)
+                                Driver.Click(dlg, "ButOk")
                             End Sub)
         Assert.True(Execute())
         Assert.Equal("Home", page.CaptionTitle)
@@ -70,6 +63,15 @@ Public Class PageTests
         Assert.Equal(1800, page.TimeSession)
     End Sub
 
+    ' Unticked, the login boxes are disabled: OK checks none of them, empty as they are.
+    <Fact>
+    Public Sub UnprotectedPageClosesWithoutAMessage()
+        kernel.SetApplicationOption("SHOW_PAGEPASSWORD")
+        Driver.OnNextDialog(Sub(dlg) Driver.Click(dlg, "ButOk"))
+        Assert.True(Execute())
+        Assert.Equal(0, page.IsPassword)
+    End Sub
+
     <Fact>
     Public Sub WithoutTheOptionTheLoginIsLeftAlone()
         page.IsPassword = -1
@@ -78,7 +80,7 @@ Public Class PageTests
         page.TimeSession = 600
         Driver.OnNextDialog(Sub(dlg)
                                 Assert.False(Driver.Find(Of Panel)(dlg, "MainPanelPassword").Visible)
-                                PressOk(dlg)
+                                Driver.Click(dlg, "ButOk")
                             End Sub)
         Assert.True(Execute())
         Assert.Equal(-1, page.IsPassword)

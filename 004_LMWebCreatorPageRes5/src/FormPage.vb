@@ -303,6 +303,14 @@ BAD_TEXT_SESSION_TIME:
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono validates the boxes when the form closes; like .NET, it leaves alone those that cannot
+    ''' be reached, hidden or disabled.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateChildren(ValidationConstraints.Selectable Or ValidationConstraints.Enabled Or ValidationConstraints.Visible)
+    End Function
+
     Private Sub CheckPassword_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckPassword.CheckedChanged
         PanelPassword.Enabled = CheckPassword.Checked
     End Sub
