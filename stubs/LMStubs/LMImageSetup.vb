@@ -16,8 +16,8 @@ Namespace LMImageSetup
     ' back into the ImageInfo objects, Cancel leaves them as they were.
     Public Class FormImageSetup
         Inherits Form
-        Public imgInfo() As ImageInfo
-        Public tabNames() As String
+        Public imgInfo() As ImageInfo = {}
+        Public tabNames() As String = {}
         Private WithEvents butOK As New Button With {.Name = "butOK", .Text = "OK", .DialogResult = DialogResult.OK, .Location = New Point(172, 262), .Size = New Size(80, 26)}
         Private tabs As New TabControl With {.Name = "tabImages", .Location = New Point(8, 8), .Size = New Size(332, 246)}
 
