@@ -123,6 +123,43 @@ Public Class AppTests
         Assert.Equal(9, prefs.Compression)
     End Sub
 
+    ' A width or height that is no number shows a message and keeps the dialog open.
+    <Fact>
+    Public Sub SizesThatAreNoNumbersAreRefused()
+        Dim project As CLMProject = NewProject()
+        Dim stillOpen As Boolean
+        Driver.OnNextDialog(Sub(dlg)
+                                Driver.Find(Of TextBox)(dlg, "TextW").Text = ""
+                                Driver.AnswerMessage(DialogResult.OK)
+                                Driver.Click(dlg, "ButOk")
+                                stillOpen = dlg.Visible
+                                Driver.Find(Of TextBox)(dlg, "TextW").Text = "800"
+                                Driver.Click(dlg, "ButOk")
+                            End Sub)
+        Assert.True(Execute("LMWebCreatorAppRes5.ComProject", project))
+        Assert.True(stillOpen)
+        Dim player As CLMPlayer
+        project.GetPlayer(player)
+        Assert.Equal(800, player.w)
+
+        Dim prefs As CLMPreference = NewPreferences()
+        Driver.OnNextDialog(Sub(dlg)
+                                Driver.Find(Of TabControl)(dlg, "TabControlPreference").SelectedIndex = 1
+                                Dim gridW As TextBox = Driver.Find(Of TextBox)(dlg, "TextGridW")
+                                Driver.OnNextDialog(Sub(box)
+                                                        box.DialogResult = DialogResult.OK
+                                                        Driver.OnNextDialog(Sub(again)
+                                                                                Driver.TypeKeys(dlg, gridW, "12")
+                                                                                Driver.Press(dlg, Driver.XK_Return)
+                                                                            End Sub, dlg)
+                                                    End Sub)
+                                Driver.TypeKeys(dlg, gridW, "ab")
+                                Driver.Press(dlg, Driver.XK_Return)
+                            End Sub)
+        Assert.True(Execute("LMWebCreatorAppRes5.ComPreference", prefs))
+        Assert.Equal(12, prefs.GridW)
+    End Sub
+
     <Fact>
     Public Sub EscapeLeavesProjectAndPreferencesAsTheyWere()
         Dim project As CLMProject = NewProject()

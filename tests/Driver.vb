@@ -1,12 +1,12 @@
 ' Drives the dialogs as a person would: a step armed before the host's call runs on the next
 ' dialog that opens, once it is active (its own timer, so a step may arm another for a nested
-' dialog or a message box).
+' dialog or a message box), or on a dialog already open once it is active again.
 Module Driver
     Private failure As Exception
     Private WithEvents watchdog As Timer
     Private ReadOnly armed As New List(Of Timer)
 
-    Sub OnNextDialog(ByVal stepOnDialog As Action(Of Form))
+    Sub OnNextDialog(ByVal stepOnDialog As Action(Of Form), Optional ByVal again As Form = Nothing)
         If watchdog Is Nothing Then
             watchdog = New Timer With {.Interval = 30000}
             watchdog.Start()
@@ -16,7 +16,7 @@ Module Driver
         armed.Add(t)
         Dim waited, active As Integer
         AddHandler t.Tick, Sub()
-                               Dim dlg As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f))
+                               Dim dlg As Form = If(again, Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible AndAlso Not before.Contains(f)))
                                waited += 1
                                ' The window manager activates the dialog a moment after it shows, and the dialog
                                ' fills itself on the Activated event that follows: the step waits a tick more.
@@ -103,8 +103,10 @@ Module Driver
     Private Declare Function XSync Lib "libX11" (ByVal display As IntPtr, ByVal discard As Boolean) As Integer
     Private ReadOnly display As IntPtr = XOpenDisplay(IntPtr.Zero)
     Public Const XK_Escape As Integer = &HFF1B
+    Public Const XK_Return As Integer = &HFF0D
 
-    ' Each key (an X keysym: a digit is its character code) is pressed and released.
+    ' Each key (an X keysym: a digit is its character code) is pressed and released; Enter and Escape
+    ' reach the dialog once the step has returned.
     Sub Press(ByVal dlg As Form, ByVal ParamArray keys As Integer())
         For Each keysym As Integer In keys
             For type As Integer = 2 To 3

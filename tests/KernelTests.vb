@@ -28,10 +28,21 @@ Public Class KernelTests
                                 Driver.OnNextDialog(Sub(url)
                                                         Driver.Find(Of TextBox)(url, "txtURL").Text = "www.example.org"
                                                         Driver.Find(Of RadioButton)(url, "radNewWindow").Checked = True
-                                                        Driver.Find(Of TextBox)(url, "txtWindowName").Text = "Preview"
-                                                        Driver.Find(Of CheckBox)(url, "chkDimension").Checked = True
-                                                        Driver.Find(Of TextBox)(url, "txtWidth").Text = "800"
-                                                        Driver.Click(url, "butOK")
+                                                        ' Enter in the window name box validates it first: a name that is no
+                                                        ' object name is refused, and nothing is saved.
+                                                        Driver.OnNextDialog(Sub(box)
+                                                                                box.DialogResult = DialogResult.OK
+                                                                                Driver.OnNextDialog(Sub(again)
+                                                                                                        Assert.Equal("", branch.LinkTo)
+                                                                                                        Driver.Find(Of TextBox)(url, "txtWindowName").Text = "Preview"
+                                                                                                        Driver.Find(Of CheckBox)(url, "chkDimension").Checked = True
+                                                                                                        Driver.Find(Of TextBox)(url, "txtWidth").Text = "800"
+                                                                                                        Driver.Click(url, "butOK")
+                                                                                                    End Sub, url)
+                                                                            End Sub)
+                                                        Driver.Find(Of TabControl)(url, "TabControl1").SelectedIndex = 1
+                                                        Driver.TypeKeys(url, Driver.Find(Of TextBox)(url, "txtWindowName"), "2nd")
+                                                        Driver.Press(url, Driver.XK_Return)
                                                     End Sub)
                                 Driver.Click(dlg, "butURL")
                                 Driver.Click(dlg, "butOK")

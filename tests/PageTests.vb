@@ -48,13 +48,22 @@ Public Class PageTests
                                 Assert.True(Driver.Find(Of Panel)(dlg, "MainPanelPassword").Visible)
                                 Driver.Find(Of CheckBox)(dlg, "CheckPassword").Checked = True
                                 Driver.Find(Of TextBox)(dlg, "TextLogin").Text = "guest"
-                                Driver.Find(Of TextBox)(dlg, "TextSessionTime").Text = "30"
                                 Driver.AnswerMessage(DialogResult.OK)
                                 Driver.Click(dlg, "ButOk")
                                 Assert.True(dlg.Visible)
                                 Assert.Equal("", page.Login)
                                 Driver.Find(Of TextBox)(dlg, "TextPassword").Text = "secret"
-                                Driver.Click(dlg, "ButOk")
+                                ' Enter in the session box validates it first: no number, a message, the dialog stays.
+                                Dim session As TextBox = Driver.Find(Of TextBox)(dlg, "TextSessionTime")
+                                Driver.OnNextDialog(Sub(box)
+                                                        box.DialogResult = DialogResult.OK
+                                                        Driver.OnNextDialog(Sub(again)
+                                                                                Driver.TypeKeys(dlg, session, "30")
+                                                                                Driver.Press(dlg, Driver.XK_Return)
+                                                                            End Sub, dlg)
+                                                    End Sub)
+                                Driver.TypeKeys(dlg, session, "abc")
+                                Driver.Press(dlg, Driver.XK_Return)
                             End Sub)
         Assert.True(Execute())
         Assert.NotEqual(0, page.IsPassword)

@@ -339,7 +339,8 @@ BAD_TEXT_SESSION_TIME:
 
     ''' <summary>
     ''' Esc cancels and Enter runs the OK handler. Returning True stops further handling of the key.
-    ''' An Enter that fails validation leaves the dialog open.
+    ''' Enter first moves the focus to OK, as a click does, so the box left behind is validated; a
+    ''' box that refuses its text keeps the focus and leaves the dialog open.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         ' if ESC
@@ -353,7 +354,7 @@ BAD_TEXT_SESSION_TIME:
         ' if ENTER
         If keyData = Keys.Enter Then
             'Close the form
-            ButOk_Click(Nothing, Nothing)
+            If ButOk.Focus() Then ButOk_Click(Nothing, Nothing)
             Return True
         End If
 

@@ -252,9 +252,10 @@ Public Class FormURL
             Me.Close()
             Return True
         ElseIf (keyData = Keys.Enter) Then
-            ' Enter from any control runs the same checks and save as OK. Focus does not move, so
-            ' txtWindowName's Validating event is not raised on this path.
-            butOK_Click(Nothing, Nothing)
+            ' Enter from any control runs the same checks and save as OK. Focus first moves to OK,
+            ' as a click does, so txtWindowName's Validating event runs and a refused name keeps
+            ' the dialog open.
+            If butOK.Focus() Then butOK_Click(Nothing, Nothing)
             ' The keyPress has been processed
             ' Return true to indicate not passing this event to base object
             Return True

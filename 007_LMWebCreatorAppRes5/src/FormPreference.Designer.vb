@@ -374,7 +374,6 @@ Partial Class FormPreference
         '
         'ButOk
         '
-        Me.ButOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.ButOk.Location = New System.Drawing.Point(236, 264)
         Me.ButOk.Name = "ButOk"
         Me.ButOk.Size = New System.Drawing.Size(75, 23)

@@ -64,10 +64,15 @@ Partial Public Class FormPreference
     End Sub
 
     ''' <summary>
-    ''' Copies the controls back into m_prefs. CInt throws if the history, grid or compression text
-    ''' is not numeric.
+    ''' Copies the controls back into m_prefs and closes with OK. A grid size that is not a number
+    ''' keeps the dialog open, and nothing is copied.
     ''' </summary>
     Private Sub ButOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButOk.Click
+
+        If Not IsNumeric(TextGridW.Text) Or Not IsNumeric(TextGridH.Text) Then
+            MsgBox(ResMan.GetString("RES_BAD_SIZE"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
+            Exit Sub
+        End If
 
         'uses short int
         m_prefs.HistoryActive = (CheckRecentlyUsedFile.Checked << 31) >> 31
@@ -94,6 +99,7 @@ Partial Public Class FormPreference
         m_prefs.Netscape6andMore = TextNetscape6.Text
 
         m_prefs.Compression = CInt(NumericUpDownCompression.Text)
+        DialogResult = Windows.Forms.DialogResult.OK
 
     End Sub
 
@@ -147,9 +153,8 @@ Partial Public Class FormPreference
         ' Enter copies the values into m_prefs before closing. Escape closes without copying, so
         ' m_prefs keeps its old values.
         If keyData = Keys.Enter Then
-            DialogResult = Windows.Forms.DialogResult.OK
             ButOk_Click(Nothing, Nothing)
-            Me.Close()
+            If DialogResult = Windows.Forms.DialogResult.OK Then Me.Close()
             Return True
         End If
 

@@ -43,8 +43,7 @@ Public Class FormProject
 
         project.FirstPageFilename = TextFirstPage.Text
         project.SoundFilename = TextSoundName.Text
-        ' CInt throws on empty or non-numeric text, and any field after this line is then left
-        ' unwritten.
+        ' ButOk_Click has checked that both are numbers.
         player.w = CInt(TextW.Text)
         player.h = CInt(TextH.Text)
         metatag.Description = TextDescription.Text
@@ -116,6 +115,12 @@ Public Class FormProject
 
     Private Sub ButOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOk.Click
 
+        ' A width or height that is not a number keeps the dialog open, and nothing is written.
+        If Not IsNumeric(TextW.Text) Or Not IsNumeric(TextH.Text) Then
+            MsgBox(ResMan.GetString("RES_BAD_SIZE"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
+            Exit Sub
+        End If
+
         If m_firstPage <> "" And _
            m_firstPage <> TextFirstPage.Text Then
             MsgBox(ResMan.GetString("RES_FIRST_PAGE_CHANGED"), MsgBoxStyle.OKOnly + MsgBoxStyle.Information, ResMan.GetString("RES_WARNING"))
@@ -156,8 +161,8 @@ Public Class FormProject
 
 #Region " processDialogKey "
     ''' <summary>
-    ''' Escape closes without FillObject, so the project is left unchanged. Enter sets OK before
-    ''' ButOk_Click, so the caller sees OK even though the dialog closes here.
+    ''' Escape closes without FillObject, so the project is left unchanged. Enter runs ButOk_Click,
+    ''' which sets OK, and closes only if it did.
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
 
@@ -168,9 +173,8 @@ Public Class FormProject
             Return True
         ElseIf keyData = Keys.Enter Then
             'Ok
-            Me.DialogResult = DialogResult.OK
             ButOk_Click(Nothing, Nothing)
-            Me.Close()
+            If Me.DialogResult = DialogResult.OK Then Me.Close()
             Return True
         End If
 
