@@ -103,6 +103,9 @@ Public Class AppTests
                                 Driver.Find(Of TabControl)(dlg, "TabControlPreference").SelectedIndex = 2
                                 ie = ChooseFile("explorer.exe")
                                 Driver.Click(dlg, "butFNSelUp")
+                                ' A cancelled choice keeps the browser that was there.
+                                Driver.OnNextDialog(Sub(files) files.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
+                                Driver.Click(dlg, "butFNSelUp")
                                 ns4 = ChooseFile("navigator4.exe")
                                 Driver.Click(dlg, "ButNetscape4")
                                 ns6 = ChooseFile("navigator6.exe")

@@ -172,6 +172,21 @@ Public Class KernelTests
         Assert.Equal(2, branch.NBranch)
     End Sub
 
+    ' A link of one or two characters is shown as it is, as a program that takes options.
+    <Fact>
+    Public Sub ShortLinkIsShown()
+        branch.LinkTo = "go"
+        Dim shown As String = Nothing, options As Boolean
+        Driver.OnNextDialog(Sub(dlg)
+                                shown = Driver.Find(Of Control)(dlg, "txtLink").Text
+                                options = Driver.Find(Of Button)(dlg, "butLinkParam").Enabled
+                                Driver.Click(dlg, "butCancel")
+                            End Sub)
+        Assert.False(Execute())
+        Assert.Equal("go", shown)
+        Assert.True(options)
+    End Sub
+
     <Fact>
     Public Sub SoundAndDelay()
         Dim sound As String = kernel.ScnPath & "ring.wav"

@@ -22,6 +22,7 @@ Imports LMHypButtonWrp5
             form = New FormButton(lang)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "UNHANDLED EXCEPTION")
+            Exit Function
         End Try
 
         form.button = butparam

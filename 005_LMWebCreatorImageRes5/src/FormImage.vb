@@ -241,6 +241,7 @@ Public Class FormImage
             CType(m_img, LMHypImageWRP5.ILMImage).SetImageAfterConfigure()
             UpdatePreview()
         End If
+        frmAspect.Dispose()
     End Sub
 
     Private Sub chkKeepAspect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeepAspect.CheckedChanged

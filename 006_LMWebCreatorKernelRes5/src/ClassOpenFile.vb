@@ -37,7 +37,7 @@ Public Class ClassOpenFile
 
            ReDim ret(0)
 		ret(0) = OpenFile.GetImageFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
 		m_kernel.SetOpenFileInitialDirectory("Path_Images", ret(0))
 		' When the drive check fails, the caller's Filename is returned unchanged, so a
 		' rejected choice leaves the previous value in place.
@@ -57,7 +57,7 @@ Public Class ClassOpenFile
 
            ReDim ret(0)
 		ret(0) = OpenFile.GetSoundFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
            m_kernel.SetOpenFileInitialDirectory("Path_Sounds", ret(0))
            If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
@@ -74,7 +74,7 @@ Public Class ClassOpenFile
 
            ReDim ret(0)
 		ret(0) = OpenFile.GetAnimFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
            m_kernel.SetOpenFileInitialDirectory("Path_Animations", ret(0))
            If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
@@ -94,7 +94,7 @@ Public Class ClassOpenFile
            'vom letzten user ausgewählten pfad für flash auslesen
            ReDim ret(0)
            ret(0) = OpenFile.GetFlashFile(parent, "", sPath)
-           If ret Is Nothing Then Return Filename
+           If ret(0) Is Nothing Then Return Filename
 
            'neuen pfad setzen
            m_kernel.SetOpenFileInitialDirectory("Path_Flash", ret(0))
@@ -118,7 +118,7 @@ Public Class ClassOpenFile
 
 		ReDim ret(0)
 		ret(0) = OpenFile.GetLinkFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
 		If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 
@@ -133,7 +133,7 @@ Public Class ClassOpenFile
 
            ReDim ret(0)
 		ret(0) = OpenFile.GetProjectFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
            ' No drive check follows, so SameScnDrive has no effect for project files.
            m_kernel.SetOpenFileInitialDirectory("Path_Projects", ret(0))
            Return ret(0)
@@ -151,7 +151,7 @@ Public Class ClassOpenFile
 
 		ReDim ret(0)
 		ret(0) = OpenFile.GetPageFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
 		If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 
@@ -166,7 +166,7 @@ Public Class ClassOpenFile
 
            ReDim ret(0)
 		ret(0) = OpenFile.GetExeFile(parent, "", sPath)
-		If ret Is Nothing Then Return Filename
+		If ret(0) Is Nothing Then Return Filename
            m_kernel.SetOpenFileInitialDirectory("Path_Exe", ret(0))
            If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)

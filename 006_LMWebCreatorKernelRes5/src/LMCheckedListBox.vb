@@ -48,8 +48,8 @@ Public Class LMCheckedListBox
         Else
             hbm = New System.IntPtr(lbitmap)
             img = System.Drawing.Image.FromHbitmap(hbm)
-            img = img.Clone
-            m_images.Add(img)
+            m_images.Add(img.Clone)
+            img.Dispose()
         End If
         If (m_checks Is Nothing) Then
             limite = 0
@@ -78,8 +78,8 @@ Public Class LMCheckedListBox
         Else
             hbm = New System.IntPtr(lbitmap)
             img = System.Drawing.Image.FromHbitmap(hbm)
-            img = img.Clone
-            m_images.Add(img)
+            m_images.Add(img.Clone)
+            img.Dispose()
         End If
         If (m_checks Is Nothing) Then
             limite = 0
@@ -118,7 +118,7 @@ Public Class LMCheckedListBox
         For i = 0 To UBound(m_checks)
             If m_checks(i) = 1 Then
                 If c = count Then
-                    GetCheckedItem = m_names(Me.Items(i) + 1)
+                    GetCheckedItem = m_names(i + 1)
                     Exit Function
                 End If
                 c = c + 1
@@ -137,7 +137,7 @@ Public Class LMCheckedListBox
             m_checks(Me.Items(index)) = 1
         End If
         ' The event is raised even if the state did not change.
-        RaiseEvent CheckedItemsChanged(index, check)
+        RaiseEvent CheckedItemsChanged(index, m_checks(Me.Items(index)))
         Me.Refresh()
     End Sub
 
@@ -177,6 +177,7 @@ Public Class LMCheckedListBox
         If (e.State And DrawItemState.Selected) Then
             itemBrush = New System.Drawing.SolidBrush(SystemColors.Highlight)
             e.Graphics.FillRectangle(itemBrush, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
+            itemBrush.Dispose()
             textColor = SystemColors.HighlightText
         Else
             e.DrawBackground()
@@ -191,9 +192,9 @@ Public Class LMCheckedListBox
         ' 18-pixel row gives a vertical offset of 4.
         dx = e.Bounds.X + (keys - buttonSize) / 2
         dy = e.Bounds.Y + (e.Bounds.Height - buttonSize) / 2
-        ' These values are kept for the hit test in MouseUp.
+        ' These values are kept for the hit test in MouseUp; cy is taken from the top of the row.
         cx = dx
-        cy = dy
+        cy = dy - e.Bounds.Y
         cwh = buttonSize
 
         ' Any nonzero value draws as checked.
@@ -202,7 +203,8 @@ Public Class LMCheckedListBox
         itemBrush = New System.Drawing.SolidBrush(SystemColors.Window)
         ' The cleared area is larger than the box so the outline is redrawn on a clean background.
         e.Graphics.FillRectangle(itemBrush, dx - 1, dy - 1, buttonSize + 3, buttonSize + 3)
-        e.Graphics.DrawRectangle(New Pen(Color.DarkGray), dx, dy, buttonSize, buttonSize)
+        itemBrush.Dispose()
+        e.Graphics.DrawRectangle(Pens.DarkGray, dx, dy, buttonSize, buttonSize)
 
         If checked Then
             ' Three tick strokes, each one pixel lower than the last, make the mark three pixels
@@ -216,6 +218,7 @@ Public Class LMCheckedListBox
 
             e.Graphics.DrawLine(checkPen, dx + 2, dy + 7, dx + 4, dy + 9)
             e.Graphics.DrawLine(checkPen, dx + 4, dy + 9, dx + 8, dy + 5)
+            checkPen.Dispose()
         End If
 
         ' The icon starts right after the 40-pixel checkbox column.
@@ -235,6 +238,7 @@ Public Class LMCheckedListBox
         itemText = m_names(Me.Items(e.Index) + 1)
         itemBrush = New System.Drawing.SolidBrush(textColor)
         e.Graphics.DrawString(itemText, Me.Font, itemBrush, New PointF(dx, dy))
+        itemBrush.Dispose()
 
         If (e.State And DrawItemState.Focus) Then
             e.DrawFocusRectangle()
@@ -269,11 +273,11 @@ Public Class LMCheckedListBox
         End If
         mouseY = e.Y - Me.ItemHeight * (i - Me.TopIndex)
         ' With CheckOnClick, a click anywhere on the row toggles it; otherwise only a click inside
-        ' the stored box does.
+        ' the box does, at the stored place within the row.
         If propCheckOnClick Then
             InverteCheckState(i)
         Else
-            If e.X >= cx And e.X < cx + cwh And e.Y >= cy And e.Y < cy + cwh Then
+            If e.X >= cx And e.X < cx + cwh And mouseY >= cy And mouseY < cy + cwh Then
                 InverteCheckState(i)
             End If
         End If

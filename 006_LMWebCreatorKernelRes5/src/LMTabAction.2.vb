@@ -71,9 +71,9 @@ Partial Public Class LMTabAction
         If m_blnInitDone = True Then
             'maj thumnail
             m_object.RefreshThumnail()
-            ' Later activations only overwrite the last thumbnail slot and follow a rename. The
+            ' Later activations only refresh the edited object's thumbnail and follow a rename. The
             ' lists are not rebuilt.
-            tobji = UBound(m_hbitmaps)
+            tobji = m_names.FindStringExact(m_LastObjectName)
             isize = cbEAObjects.ItemHeight - 2
             Try
                 m_hbitmaps(tobji) = m_object.GetThumnail(isize, isize)
@@ -212,7 +212,7 @@ Partial Public Class LMTabAction
         If Not m_blnInitDone Then ActivateForm()
 
         res = False
-        If m_tooltip.Message.Length > 0 Then res = True
+        If Not (m_tooltip Is Nothing) AndAlso m_tooltip.Message.Length > 0 Then res = True
         If lbRollOver.CheckedItemsCount <> 0 Then res = True
         If Me.lbEventAction.Items.Count <> 0 Then res = True
 

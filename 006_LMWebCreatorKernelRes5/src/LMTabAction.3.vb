@@ -96,6 +96,7 @@ Partial Public Class LMTabAction
             e.Graphics.FillRectangle(itemBrush, e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
             textColor = SystemColors.WindowText
         End If
+        itemBrush.Dispose()
         itemBrush = New System.Drawing.SolidBrush(textColor)
 
         dx = e.Bounds.X + 1
@@ -109,6 +110,7 @@ Partial Public Class LMTabAction
             img = System.Drawing.Image.FromHbitmap(hbm)
             imageRect = New System.Drawing.Rectangle(dx, dy, ddx, ddx)
             e.Graphics.DrawImage(img, imageRect, 0, 0, img.Width, img.Height, GraphicsUnit.Pixel)
+            img.Dispose()
         End If
         'display of the text
         textFont = New Font("Arial", 8.0!)
@@ -117,6 +119,7 @@ Partial Public Class LMTabAction
         ' a 2.5-pixel offset.
         dy = e.Bounds.Y + (e.Bounds.Height - Me.Font.Height) / 2
         e.Graphics.DrawString(m_names.Items(cbEAObjects.Items(e.Index)), Me.Font, itemBrush, New PointF(dx, dy))
+        itemBrush.Dispose()
         If (e.State And DrawItemState.Focus) Then
             e.DrawFocusRectangle()
         End If

@@ -40,11 +40,10 @@ Public Class LMTabBranch
             If UCase(Mid(.LinkTo, 1, 7)) = "HTTP://" Then txtLink.Text = .LinkTo
             If UCase(Mid(.LinkTo, 1, 8)) = "HTTPS://" Then txtLink.Text = .LinkTo
             If UCase(Mid(.LinkTo, 1, 6)) = "FTP://" Then txtLink.Text = .LinkTo
-            ' Len - 3 + 1 is where the last three characters start. For "home.pag" (8 characters)
-            ' it is 6, giving "PAG".
-            If UCase(Mid(.LinkTo, Len(.LinkTo) - 3 + 1, 3)) = "PAG" Then txtLink.Text = .LinkTo
-            If UCase(Mid(.LinkTo, Len(.LinkTo) - 3 + 1, 3)) = "EXE" Then txtLink.Text = .LinkTo : butLinkParam.Enabled = True
-            If UCase(Mid(.LinkTo, Len(.LinkTo) - 3 + 1, 3)) = "COM" Then txtLink.Text = .LinkTo : butLinkParam.Enabled = True
+            ' The last three characters: "home.pag" gives "PAG"; a shorter link is taken whole.
+            If UCase(Strings.Right(.LinkTo, 3)) = "PAG" Then txtLink.Text = .LinkTo
+            If UCase(Strings.Right(.LinkTo, 3)) = "EXE" Then txtLink.Text = .LinkTo : butLinkParam.Enabled = True
+            If UCase(Strings.Right(.LinkTo, 3)) = "COM" Then txtLink.Text = .LinkTo : butLinkParam.Enabled = True
             ' Empty here means no prefix or extension above matched, so the link is shown and
             ' treated like a program that takes launch options.
             If txtLink.Text = "" Then txtLink.Text = .LinkTo : butLinkParam.Enabled = True
