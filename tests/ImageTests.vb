@@ -89,11 +89,22 @@ Public Class ImageTests
                                 Driver.AnswerMessage(DialogResult.OK)
                                 Enter(width, "wide", name)
                                 Enter(width, "120", name)
-                                Driver.Click(dlg, "ButOk")
+                                ' Enter validates the box it leaves, as OK does: a refused height keeps the dialog open.
+                                Dim height As TextBox = Driver.Find(Of TextBox)(dlg, "txtHeight")
+                                Driver.OnNextDialog(Sub(box)
+                                                        box.DialogResult = DialogResult.OK
+                                                        Driver.OnNextDialog(Sub(again)
+                                                                                Driver.TypeKeys(dlg, height, "90")
+                                                                                Driver.Press(dlg, Driver.XK_Return)
+                                                                            End Sub, dlg)
+                                                    End Sub)
+                                Driver.TypeKeys(dlg, height, "tall")
+                                Driver.Press(dlg, Driver.XK_Return)
                             End Sub)
         Assert.True(Execute())
         Assert.Equal("Logo", img.ObjectName)
         Assert.Equal(120, img.w)
+        Assert.Equal(90, img.h)
     End Sub
 
     <Fact>

@@ -924,6 +924,9 @@ Public Class FormButton
             Return True
             'Appeler l'action du bouton standard si on appuie sur la touche Enter
         ElseIf (keyData = Keys.Enter) Then
+            ' Focus moves to OK first, as a click does, so the box left behind is validated; a
+            ' refused value keeps the dialog open.
+            If Not ButOk.Focus() Then Return True
             Me.DialogResult = System.Windows.Forms.DialogResult.OK
             ' DialogResult is set to OK before the OK handler closes the form, so a ShowDialog
             ' caller sees OK.

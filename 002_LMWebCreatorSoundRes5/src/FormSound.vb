@@ -94,6 +94,9 @@ Public Class FormSound
             Close()
             Return True
         ElseIf keyData = System.Windows.Forms.Keys.Enter Then
+            ' Focus moves to OK first, as a click does, so the box left behind is validated; a
+            ' refused value keeps the dialog open.
+            If Not ButOk.Focus() Then Return True
             DialogResult = Windows.Forms.DialogResult.OK
             Close()
             Return True

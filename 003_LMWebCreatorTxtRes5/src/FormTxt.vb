@@ -275,6 +275,9 @@ Public Class FormTxt
         End If
         ' Enter commits through the same path as the OK button before closing.
         If keyData = Keys.Enter Then
+            ' Focus moves to OK first, as a click does, so the box left behind is validated; a
+            ' refused value keeps the dialog open.
+            If Not ButOk.Focus() Then Return True
             Me.DialogResult = Windows.Forms.DialogResult.OK
             ButOk_Click(Nothing, Nothing)
             Me.Close()

@@ -480,6 +480,9 @@ Public Class FormTxtBranch
             Me.Close()
             retval = True
         ElseIf keyData = Keys.Enter Then
+            ' Focus moves to OK first, as a click does, so the box left behind is validated; a
+            ' refused value keeps the dialog open.
+            If Not ButOk.Focus() Then Return True
             ' DialogResult is set before ButOk_Click closes the form. Closing a modal form with no
             ' DialogResult makes ShowDialog return Cancel.
             Me.DialogResult = System.Windows.Forms.DialogResult.OK

@@ -350,6 +350,9 @@ Public Class FormImage
             Close()
             Return True
         ElseIf keyData = System.Windows.Forms.Keys.Enter Then
+            ' Focus moves to OK first, as a click does, so the box left behind is validated; a
+            ' refused value keeps the dialog open.
+            If Not ButOk.Focus() Then Return True
             DialogResult = Windows.Forms.DialogResult.OK
             ' Enter goes through the same path as the OK button, so the action tab is committed.
             ButOk_Click(Nothing, Nothing)
