@@ -126,9 +126,15 @@ Module Driver
 
     ' Types text into a box (a text or a number box) key by key; the keys are handled before this returns.
     Sub TypeKeys(ByVal dlg As Form, ByVal box As Object, ByVal text As String)
+        ' What the window manager still sends after a message box is handled before the box takes the focus.
+        Settle()
         box.Focus()
         box.Select(0, box.Text.Length)
         Press(dlg, text.Select(Function(c) AscW(c)).ToArray())
+        Settle()
+    End Sub
+
+    Private Sub Settle()
         For i As Integer = 1 To 5
             Application.DoEvents()
             Threading.Thread.Sleep(20)

@@ -89,7 +89,15 @@ Public Class ImageTests
                                 Driver.AnswerMessage(DialogResult.OK)
                                 Enter(width, "wide", name)
                                 Enter(width, "120", name)
-                                ' Enter validates the box it leaves, as OK does: a refused height keeps the dialog open.
+                                Driver.Click(dlg, "ButOk")
+                            End Sub)
+        Assert.True(Execute())
+        Assert.Equal("Logo", img.ObjectName)
+        Assert.Equal(120, img.w)
+
+        ' Enter validates the box it leaves, as OK does: a refused height keeps the dialog open.
+        Driver.OnNextDialog(Sub(dlg)
+                                ShowTab(dlg, "TabGeneral")
                                 Dim height As TextBox = Driver.Find(Of TextBox)(dlg, "txtHeight")
                                 Driver.OnNextDialog(Sub(box)
                                                         box.DialogResult = DialogResult.OK
@@ -102,8 +110,6 @@ Public Class ImageTests
                                 Driver.Press(dlg, Driver.XK_Return)
                             End Sub)
         Assert.True(Execute())
-        Assert.Equal("Logo", img.ObjectName)
-        Assert.Equal(120, img.w)
         Assert.Equal(90, img.h)
     End Sub
 
