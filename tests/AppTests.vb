@@ -148,16 +148,7 @@ Public Class AppTests
         Dim prefs As CLMPreference = NewPreferences()
         Driver.OnNextDialog(Sub(dlg)
                                 Driver.Find(Of TabControl)(dlg, "TabControlPreference").SelectedIndex = 1
-                                Dim gridW As TextBox = Driver.Find(Of TextBox)(dlg, "TextGridW")
-                                Driver.OnNextDialog(Sub(box)
-                                                        box.DialogResult = DialogResult.OK
-                                                        Driver.OnNextDialog(Sub(again)
-                                                                                Driver.TypeKeys(dlg, gridW, "12")
-                                                                                Driver.Press(dlg, Driver.XK_Return)
-                                                                            End Sub, dlg)
-                                                    End Sub)
-                                Driver.TypeKeys(dlg, gridW, "ab")
-                                Driver.Press(dlg, Driver.XK_Return)
+                                Driver.EnterRefusedThenAccepted(dlg, Driver.Find(Of TextBox)(dlg, "TextGridW"), "ab", "12")
                             End Sub)
         Assert.True(Execute("LMWebCreatorAppRes5.ComPreference", prefs))
         Assert.Equal(12, prefs.GridW)

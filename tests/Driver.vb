@@ -141,6 +141,20 @@ Module Driver
         Next
     End Sub
 
+    ' Types a refused value into a box and presses Enter; answers the message that follows and,
+    ' once the dialog is active again, types the accepted value and presses Enter.
+    Sub EnterRefusedThenAccepted(ByVal dlg As Form, ByVal box As Control, ByVal refused As String, ByVal accepted As String)
+        OnNextDialog(Sub(message)
+                         message.DialogResult = DialogResult.OK
+                         OnNextDialog(Sub(again)
+                                          TypeKeys(dlg, box, accepted)
+                                          Press(dlg, XK_Return)
+                                      End Sub, dlg)
+                     End Sub)
+        TypeKeys(dlg, box, refused)
+        Press(dlg, XK_Return)
+    End Sub
+
     ' Answers a message box with the given button, after checking that it opened.
     Sub AnswerMessage(ByVal result As DialogResult)
         OnNextDialog(Sub(box) box.DialogResult = result)

@@ -98,16 +98,7 @@ Public Class ImageTests
         ' Enter validates the box it leaves, as OK does: a refused height keeps the dialog open.
         Driver.OnNextDialog(Sub(dlg)
                                 ShowTab(dlg, "TabGeneral")
-                                Dim height As TextBox = Driver.Find(Of TextBox)(dlg, "txtHeight")
-                                Driver.OnNextDialog(Sub(box)
-                                                        box.DialogResult = DialogResult.OK
-                                                        Driver.OnNextDialog(Sub(again)
-                                                                                Driver.TypeKeys(dlg, height, "90")
-                                                                                Driver.Press(dlg, Driver.XK_Return)
-                                                                            End Sub, dlg)
-                                                    End Sub)
-                                Driver.TypeKeys(dlg, height, "tall")
-                                Driver.Press(dlg, Driver.XK_Return)
+                                Driver.EnterRefusedThenAccepted(dlg, Driver.Find(Of TextBox)(dlg, "txtHeight"), "tall", "90")
                             End Sub)
         Assert.True(Execute())
         Assert.Equal(90, img.h)

@@ -54,16 +54,7 @@ Public Class PageTests
                                 Assert.Equal("", page.Login)
                                 Driver.Find(Of TextBox)(dlg, "TextPassword").Text = "secret"
                                 ' Enter in the session box validates it first: no number, a message, the dialog stays.
-                                Dim session As TextBox = Driver.Find(Of TextBox)(dlg, "TextSessionTime")
-                                Driver.OnNextDialog(Sub(box)
-                                                        box.DialogResult = DialogResult.OK
-                                                        Driver.OnNextDialog(Sub(again)
-                                                                                Driver.TypeKeys(dlg, session, "30")
-                                                                                Driver.Press(dlg, Driver.XK_Return)
-                                                                            End Sub, dlg)
-                                                    End Sub)
-                                Driver.TypeKeys(dlg, session, "abc")
-                                Driver.Press(dlg, Driver.XK_Return)
+                                Driver.EnterRefusedThenAccepted(dlg, Driver.Find(Of TextBox)(dlg, "TextSessionTime"), "abc", "30")
                             End Sub)
         Assert.True(Execute())
         Assert.NotEqual(0, page.IsPassword)
