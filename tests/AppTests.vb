@@ -152,6 +152,13 @@ Public Class AppTests
                             End Sub)
         Assert.True(Execute("LMWebCreatorAppRes5.ComPreference", prefs))
         Assert.Equal(12, prefs.GridW)
+
+        ' A number box emptied and left with Enter takes a value back, as when OK is clicked.
+        Driver.OnNextDialog(Sub(dlg)
+                                Driver.TypeKeys(dlg, Driver.Find(Of NumericUpDown)(dlg, "NumericUpDownUsedFile"), ChrW(Driver.XK_BackSpace))
+                                Driver.Press(dlg, Driver.XK_Return)
+                            End Sub)
+        Assert.True(Execute("LMWebCreatorAppRes5.ComPreference", prefs))
     End Sub
 
     <Fact>

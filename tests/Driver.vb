@@ -104,6 +104,7 @@ Module Driver
     Private ReadOnly display As IntPtr = XOpenDisplay(IntPtr.Zero)
     Public Const XK_Escape As Integer = &HFF1B
     Public Const XK_Return As Integer = &HFF0D
+    Public Const XK_BackSpace As Integer = &HFF08
 
     ' Each key (an X keysym: a digit is its character code) is pressed and released; Enter and Escape
     ' reach the dialog once the step has returned.

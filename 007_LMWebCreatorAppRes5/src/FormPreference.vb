@@ -153,6 +153,9 @@ Partial Public Class FormPreference
         ' Enter copies the values into m_prefs before closing. Escape closes without copying, so
         ' m_prefs keeps its old values.
         If keyData = Keys.Enter Then
+            ' Focus moves to OK first, as a click does, so a number box left empty takes its value
+            ' back before it is read.
+            If Not ButOk.Focus() Then Return True
             ButOk_Click(Nothing, Nothing)
             If DialogResult = Windows.Forms.DialogResult.OK Then Me.Close()
             Return True
