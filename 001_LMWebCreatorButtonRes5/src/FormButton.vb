@@ -196,11 +196,10 @@ Public Class FormButton
         Dim blue, green As Integer
         Dim isTrans As Boolean
         Dim red As Integer
-        ' IIf turns the COM value into a strict Boolean before it is given to Checked.
-        CheckUseRaiseText.Checked = IIf(button.UseTxtRaisedText, True, False)
+        CheckUseRaiseText.Checked = button.UseTxtRaisedText
         panTxtRaisedText.Enabled = Not CheckUseRaiseText.Checked
         ' Use Raise Size
-        CheckUseRaiseSetting.Checked = IIf(button.UseTxtRaisedSetting, True, False)
+        CheckUseRaiseSetting.Checked = button.UseTxtRaisedSetting
         panTxtRaisedSetting.Enabled = Not CheckUseRaiseSetting.Checked
         ' Select appropriate button style panel
         Select Case button.ButtonStyle
@@ -237,8 +236,8 @@ Public Class FormButton
             butColBordure.Enabled = False
             chkTransBordure.Checked = True
         End If
-        chkDownPos3d.Enabled = IIf(button.Is2States, True, False)
-        chkDownPosBitmap.Enabled = IIf(button.Is2States, True, False)
+        chkDownPos3d.Enabled = button.Is2States
+        chkDownPosBitmap.Enabled = button.Is2States
         ' Removing first and then adding only when two-state keeps TabLink1 present at most once
         ' and only for two-state buttons. A re-added page goes to the end of the tab list.
         TabControlLink.TabPages.Remove(TabLink1)
@@ -445,15 +444,15 @@ Public Class FormButton
                 radInvisible.Checked = True
         End Select
         ' Fill labels, bitmaps and other button-style specific stuff.
-        chk2state3d.Checked = IIf(button.Is2States, True, False)
-        chkDownPos3d.Checked = IIf(button.IsPressOnStart, True, False)
+        chk2state3d.Checked = button.Is2States
+        chkDownPos3d.Checked = button.IsPressOnStart
         ' Same remove-then-add rule as in InitializeControlStates, so TabLink1 is never listed
         ' twice.
         TabControlLink.TabPages.Remove(TabLink1)
         If button.Is2States Then TabControlLink.TabPages.Add(TabLink1)
 
-        chk2stateBitmap.Checked = IIf(button.Is2States, True, False)
-        chkDownPosBitmap.Checked = IIf(button.IsPressOnStart, True, False)
+        chk2stateBitmap.Checked = button.Is2States
+        chkDownPosBitmap.Checked = button.IsPressOnStart
 
         ' These assignments also set the enabled state of each delete button through the
         ' TextChanged handlers, which have no init guard.
@@ -805,7 +804,7 @@ Public Class FormButton
         button.Is2States = chk2state3d.Checked
         ' Both two-state boxes also drive the enabled state of both start-pressed boxes, whichever
         ' style panel is visible.
-        chk2stateBitmap.Checked = IIf(button.Is2States, True, False)
+        chk2stateBitmap.Checked = button.Is2States
         TabControlLink.TabPages.Remove(TabLink1)
         If button.Is2States Then TabControlLink.TabPages.Add(TabLink1)
         UpdatePreview()
@@ -818,7 +817,6 @@ Public Class FormButton
     End Sub
 
     Private Sub CheckUseRaiseText_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckUseRaiseText.CheckedChanged
-        Dim IsInitDlg As Boolean = True
         ' There is no init guard here. When checked, even during the initial fill, the pressed
         ' text box is emptied, and through its TextChanged handler m_labelDown.Text becomes empty
         ' too.
@@ -826,7 +824,7 @@ Public Class FormButton
         panTxtRaisedText.Enabled = Not CheckUseRaiseText.Checked
 
         ' Clear the text box
-        If CheckUseRaiseText.Checked = IsInitDlg Then
+        If CheckUseRaiseText.Checked Then
             txtButTextPressed.Text = ""
         End If
     End Sub

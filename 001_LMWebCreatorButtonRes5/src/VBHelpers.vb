@@ -21,19 +21,16 @@ Module VBHelpers
         Dim fOutline As Boolean
         Dim clrOL As Long
         Dim clrShadow As Long
-        Dim nwt As LMUtilCOM5.CLMUtil
+        Dim util As LMUtilCOM5.CLMUtil
         Dim iRet As Integer
 
         lbl.GetFont(fntLbl)
         ' The label's current colours seed the dialog; fOutline is never changed here, so the
         ' label keeps its outline setting.
         lbl.GetTextColor(clrLbl, clrOL, clrShadow, fOutline)
-        nwt = New LMUtilCOM5.CLMUtilClass
-        Dim phwnd As Object
-        phwnd = hwnd
-        iRet = nwt.ChooseFontA(phwnd, _
+        util = New LMUtilCOM5.CLMUtilClass
+        iRet = util.ChooseFontA(hwnd, _
                     fntLbl, clrLbl, clrOL, clrShadow, lang, slang)
-        hwnd = phwnd
         ' A zero result leaves the label untouched; any nonzero result writes the colours back.
         If Not iRet = 0 Then
             lbl.SetTextColor(clrLbl, clrOL, clrShadow, fOutline)
