@@ -16,7 +16,7 @@ Public Class ComClass
 
         Dim f As New FormSound(lang)
 
-        f.m_sound = CType(soundparam, LMHypSoundWRP5.CLMSound)
+        f.m_sound = soundparam
         ' For "en-US", lang gets "en" and slang gets "US"; shorter input leaves slang empty.
         f.lang = Mid(lang, 1, 2)
         f.slang = Mid(lang, 4, 2)
