@@ -14,9 +14,8 @@ Public Class ComTxtBranch
 #End Region
 
     Function Execute(ByRef txtparam As Object, ByRef txtbranchparam As Object, ByRef branchparam As Object, ByRef tooltipparam As Object, ByVal curname As String, ByVal lang As String) As Long
-        ' The result is compared with dlg.m_IsDoingSometing after OK. It only matters when the
-        ' form has nothing to show, as with a sound track.
-        Dim IsDoingSometing As Boolean = True 'ne s intéresse qu'au cas où le formulaire ne s'affiche pas (cas du piste sonore)
+        ' dlg.m_IsDoingSomething is read after OK. It only matters when the form has nothing to
+        ' show, as with a sound track.
         Dim dlg As FormTxtBranch = New FormTxtBranch(lang)
         ' lang is expected as "xx-YY": characters 1-2 go to m_lang and 4-5 to m_slang. A shorter
         ' string yields shorter or empty parts.
@@ -35,7 +34,7 @@ Public Class ComTxtBranch
         If (dlg.ShowDialog() = DialogResult.OK) Then
             ' 1 means OK with something done, 0 means OK with nothing done, and -1 means any other
             ' dialog result.
-            If dlg.m_IsDoingSometing = IsDoingSometing Then
+            If dlg.m_IsDoingSomething Then
                 Execute = 1
             Else
                 Execute = 0

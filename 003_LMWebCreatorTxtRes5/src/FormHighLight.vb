@@ -50,16 +50,15 @@ Public Class FormHighLight
         If Inv = True Then
             PanelSample.BackColor = SystemColors.Control
         Else
-            ' The bytes are widened to Integer for FromArgb. Alpha stays 255, so the sample is
-            ' always opaque.
-            PanelSample.BackColor = Color.FromArgb(CInt(R), CInt(G), CInt(B))
+            ' Alpha stays 255, so the sample is always opaque.
+            PanelSample.BackColor = Color.FromArgb(R, G, B)
         End If
     End Sub
     'Button
     Private Sub ButColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButColor.Click
         Dim clr As Color
         ' Open Color Choose dialog
-        clr = KernelUtil.ChooseColor(m_kernel, Me, Color.FromArgb(CInt(R), CInt(G), CInt(B)))
+        clr = KernelUtil.ChooseColor(m_kernel, Me, Color.FromArgb(R, G, B))
         ' The picked colour is stored even while transparent is checked. The sample keeps the
         ' control colour until the box is unchecked.
         R = clr.R

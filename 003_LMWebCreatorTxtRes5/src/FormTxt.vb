@@ -64,7 +64,7 @@ Public Class FormTxt
         End With
     End Sub
 
-    Private Sub UpdatePreviewBackgound()
+    Private Sub UpdatePreviewBackground()
         With txt
             Dim bd As Boolean, col As Color
             Dim rouge As Integer, vert As Integer, bleu As Integer
@@ -121,20 +121,18 @@ Public Class FormTxt
     End Sub
 
     Private Sub FillTxtTab()
-        Dim cbd As CheckBox
         Dim rouge As Integer, vert As Integer, bleu As Integer
         With txt
-            cbd = CheckTransDocumentBkColor
             ' Checked receives the stored transparency flag; if that changes the box,
             ' CheckedChanged writes the same flag back to txt.
-            .GetDocumentBackgroundColor(rouge, vert, bleu, cbd.Checked)
+            .GetDocumentBackgroundColor(rouge, vert, bleu, CheckTransDocumentBkColor.Checked)
         End With
         NUDTopMargin.Value = txt.margetop
         NUDBottomMargin.Value = txt.margebottom
         NUDLeftMargin.Value = txt.margeleft
         NUDRightMargin.Value = txt.margeright
         CheckRuler.Checked = txt.ShowTabRuler
-        UpdatePreviewBackgound()
+        UpdatePreviewBackground()
     End Sub
 
     ''' <summary>
@@ -165,16 +163,16 @@ Public Class FormTxt
 
     Private Sub ButChooseFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim LmUtil As LMUtilCOM5.CLMUtil
-        Dim [cbool] As Boolean
+        Dim underline As Boolean
         Dim rouge As Integer, vert As Integer, bleu As Integer
         Dim police As Long
 
         With txt
             .GetFont(police)
-            .GetTextColor(rouge, vert, bleu, [cbool])
+            .GetTextColor(rouge, vert, bleu, underline)
             LmUtil = New LMUtilCOM5.CLMUtil
             If LmUtil.ChooseFontA(Me.Handle, police, rouge, vert, bleu, lang, slang) Then
-                .SetTextColor(rouge, vert, bleu, [cbool])
+                .SetTextColor(rouge, vert, bleu, underline)
             End If
         End With
 
@@ -210,7 +208,7 @@ Public Class FormTxt
             ' background leaves it transparent.
             .SetDocumentBackgroundColor(col.R, col.G, col.B, fb)
         End With
-        UpdatePreviewBackgound()
+        UpdatePreviewBackground()
 
     End Sub
 
@@ -223,7 +221,7 @@ Public Class FormTxt
             ' restores the earlier colour.
             .SetDocumentBackgroundColor(rb, vb, bb, CheckTransDocumentBkColor.Checked)
         End With
-        UpdatePreviewBackgound()
+        UpdatePreviewBackground()
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged

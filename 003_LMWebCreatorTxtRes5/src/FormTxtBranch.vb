@@ -26,7 +26,7 @@ Public Class FormTxtBranch
     Public m_lang As String
     Public m_slang As String
     ' Is the dialog performing other LMBranch Mutators ?
-    Public m_IsDoingSometing As Boolean
+    Public m_IsDoingSomething As Boolean
 
     ' =====================================================================
     ' >>  ANY CHANGES HERE MUST BE REPLICATED IN FormSupp.frm
@@ -40,11 +40,11 @@ Public Class FormTxtBranch
     ' assign it to the current object (LMCurBranch)
     Private Sub ButOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOk.Click
         ' When the branch already has a LinkTo, this stays True. Otherwise the action tab decides.
-        m_IsDoingSometing = True
+        m_IsDoingSomething = True
         ' are we done with updata?
         If m_branch.LinkTo = "" Then
             ' No... Update another page
-            m_IsDoingSometing = LmTabAction.IsDoingSometing()
+            m_IsDoingSomething = LmTabAction.IsDoingSomething()
         End If
 
         ' If form is shown modeless (ie as part of DHTML translation, we must apply changes as
@@ -121,14 +121,14 @@ Public Class FormTxtBranch
                                        Red, Green, Blue, CheckATransBKColor.Checked)
         ' FromArgb throws ArgumentException if any component is outside 0 to 255. The resulting
         ' colour is always opaque (alpha 255).
-        PanelALinkColor.BackColor = Color.FromArgb(CInt(RedLi), CInt(GreenLi), CInt(BlueLi))
-        PanelALinkBKColor.BackColor = Color.FromArgb(CInt(Red), CInt(Green), CInt(Blue))
+        PanelALinkColor.BackColor = Color.FromArgb(RedLi, GreenLi, BlueLi)
+        PanelALinkBKColor.BackColor = Color.FromArgb(Red, Green, Blue)
 
         ' Get data from the branch object
         m_txtbranch.GetDataVisitedLink(CheckVLink.Checked, RedLi, GreenLi, BlueLi, CheckVStrike.Checked, CheckVUnderline.Checked,  _
                                        Red, Green, Blue, CheckVTransBKColor.Checked)
-        PanelVLinkColor.BackColor = Color.FromArgb(CInt(RedLi), CInt(GreenLi), CInt(BlueLi))
-        PanelVLinkBKColor.BackColor = Color.FromArgb(CInt(Red), CInt(Green), CInt(Blue))
+        PanelVLinkColor.BackColor = Color.FromArgb(RedLi, GreenLi, BlueLi)
+        PanelVLinkBKColor.BackColor = Color.FromArgb(Red, Green, Blue)
 
 
         ' The panels are set directly because CheckedChanged does not fire when the loaded flag
@@ -136,8 +136,8 @@ Public Class FormTxtBranch
         PanelALink.Enabled = CheckALink.Checked
         PanelVLink.Enabled = CheckVLink.Checked
 
-        UpdateSampleALinkVisbleState(PanelALink.Enabled)
-        UpdateSampleVLinkVisbleState(PanelVLink.Enabled)
+        UpdateSampleALinkVisibleState(PanelALink.Enabled)
+        UpdateSampleVLinkVisibleState(PanelVLink.Enabled)
 
     End Sub
 
@@ -148,17 +148,13 @@ Public Class FormTxtBranch
         Dim green As Integer
         Dim blue As Integer
 
-        ' The first value returned lands in blue and is passed as the red argument of FromArgb, so
-        ' the channel order matches the Red, Green, Blue call in FillHyperTextProperties.
-        m_txt.GetDocumentBackgroundColor(blue, green, red, fIsTransparent)
+        m_txt.GetDocumentBackgroundColor(red, green, blue, fIsTransparent)
 
         ' Compute background color
-        mycolor = Nothing
-
         If fIsTransparent = False Then
             ' The preview panel takes the document background. The link's own background is drawn
             ' over it by DrawSetupLinkWindow in the Paint handler.
-            mycolor = Color.FromArgb(blue, green, red)
+            mycolor = Color.FromArgb(red, green, blue)
         Else
             mycolor = Color.Transparent
         End If
@@ -180,15 +176,11 @@ Public Class FormTxtBranch
         Dim green As Integer
         Dim blue As Integer
 
-        ' The first value returned lands in blue and is passed as the red argument of FromArgb, so
-        ' the channel order matches the Red, Green, Blue call in FillHyperTextProperties.
-        m_txt.GetDocumentBackgroundColor(blue, green, red, fIsTransparent)
+        m_txt.GetDocumentBackgroundColor(red, green, blue, fIsTransparent)
 
         ' Compute background color
-        mycolor = Nothing
-
         If fIsTransparent = False Then
-            mycolor = Color.FromArgb(blue, green, red)
+            mycolor = Color.FromArgb(red, green, blue)
         Else
             mycolor = Color.Transparent
         End If
@@ -206,11 +198,11 @@ Public Class FormTxtBranch
     ''' <summary>
     ''' state is untyped under Option Strict Off and is converted to Boolean on assignment.
     ''' </summary>
-    Private Sub UpdateSampleALinkVisbleState(ByVal state)
+    Private Sub UpdateSampleALinkVisibleState(ByVal state)
         PanelALinkPreview.Visible = state
     End Sub
 
-    Private Sub UpdateSampleVLinkVisbleState(ByVal state)
+    Private Sub UpdateSampleVLinkVisibleState(ByVal state)
         PanelVLinkPreview.Visible = state
     End Sub
 
@@ -277,7 +269,7 @@ Public Class FormTxtBranch
         ' Unlike the visited link, ticking the active link box only re-enables the group and keeps
         ' its current colours.
         PanelALink.Enabled = CheckALink.Checked
-        UpdateSampleALinkVisbleState(PanelALink.Enabled)
+        UpdateSampleALinkVisibleState(PanelALink.Enabled)
     End Sub
 
     '*******************************************************************************
@@ -303,16 +295,15 @@ Public Class FormTxtBranch
                                                   Red, Green, Blue, CheckVTransBKColor.Checked)
 
             ' fill the new data now
-            PanelVLinkColor.BackColor = Color.FromArgb(CInt(RedLi), CInt(GreenLi), CInt(BlueLi))
-            PanelVLinkBKColor.BackColor = Color.FromArgb(CInt(Red), CInt(Green), CInt(Blue))
+            PanelVLinkColor.BackColor = Color.FromArgb(RedLi, GreenLi, BlueLi)
+            PanelVLinkBKColor.BackColor = Color.FromArgb(Red, Green, Blue)
         End If
-        UpdateSampleVLinkVisbleState(PanelVLink.Enabled)
+        UpdateSampleVLinkVisibleState(PanelVLink.Enabled)
     End Sub
 
     Private Sub ButVLinkColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButVLinkColor.Click
         Dim MyColor As Color
 
-        MyColor = Nothing
         ' Rebuilding from R, G and B hands ChooseColor a plain opaque colour, without alpha or a
         ' named-colour identity.
         MyColor = Color.FromArgb(PanelVLinkColor.BackColor.R, PanelVLinkColor.BackColor.G, PanelVLinkColor.BackColor.B)
@@ -329,7 +320,6 @@ Public Class FormTxtBranch
     Private Sub ButVLinkBKColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButVLinkBKColor.Click
         Dim MyColor As Color
 
-        MyColor = Nothing
         MyColor = Color.FromArgb(PanelVLinkBKColor.BackColor.R, PanelVLinkBKColor.BackColor.G, PanelVLinkBKColor.BackColor.B)
         MyColor = KernelUtil.ChooseColor(m_kernel, Me, MyColor)
 
@@ -344,7 +334,6 @@ Public Class FormTxtBranch
     Private Sub ButALinkColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButALinkColor.Click
         Dim MyColor As Color
 
-        MyColor = Nothing
         MyColor = Color.FromArgb(PanelALinkColor.BackColor.R, PanelALinkColor.BackColor.G, PanelALinkColor.BackColor.B)
         MyColor = KernelUtil.ChooseColor(m_kernel, Me, MyColor)
 
@@ -359,7 +348,6 @@ Public Class FormTxtBranch
     Private Sub ButALinkBKColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButALinkBKColor.Click
         Dim MyColor As Color
 
-        MyColor = Nothing
         MyColor = Color.FromArgb(PanelALinkBKColor.BackColor.R, PanelALinkBKColor.BackColor.G, PanelALinkBKColor.BackColor.B)
         MyColor = KernelUtil.ChooseColor(m_kernel, Me, MyColor)
 

@@ -205,7 +205,7 @@ Partial Public Class LMTabAction
 
     End Sub
 
-    Function IsDoingSometing() As Boolean
+    Function IsDoingSomething() As Boolean
         Dim res As Boolean
 
         ' Activation fills the list boxes. Without it, the counts below would be zero.
@@ -216,7 +216,7 @@ Partial Public Class LMTabAction
         If lbRollOver.CheckedItemsCount <> 0 Then res = True
         If Me.lbEventAction.Items.Count <> 0 Then res = True
 
-        IsDoingSometing = res
+        IsDoingSomething = res
     End Function
 
     Sub OK()
