@@ -58,9 +58,7 @@ Public Class FormPage
         Dim bytRed As Byte
         page.GetColor(bytRed, bytGreen, bytBlue, blnFlag)
 
-        Dim colColor As Color = New Color()
-        colColor = System.Drawing.Color.FromArgb(bytRed, bytGreen, bytBlue)
-        PanelColor.BackColor = colColor
+        PanelColor.BackColor = System.Drawing.Color.FromArgb(bytRed, bytGreen, bytBlue)
 
         ' An empty background file means colour mode. Only the panel for the active mode is
         ' enabled.
@@ -127,11 +125,11 @@ Public Class FormPage
     End Sub
 
     Private Sub FillGeneralTab()
-        Dim yObj As Integer
-        Dim xObj As Integer
+        Dim h As Integer
+        Dim w As Integer
 
-        page.GetDefaultWH(xObj, yObj)
-        LmTabGeneral1.SetDefaultSizeAndPos(0, 0, xObj, yObj)
+        page.GetDefaultWH(w, h)
+        LmTabGeneral1.SetDefaultSizeAndPos(0, 0, w, h)
         LmTabGeneral1.SetKernel(m_kernel)
         LmTabGeneral1.SetObjet(page, "Page")
         LmTabGeneral1.ChangeForPage()
@@ -150,14 +148,12 @@ Public Class FormPage
     End Sub
 
     Private Sub ButOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButOk.Click
-        Dim blnTrue As Boolean = True
-
         ' This runs before the login check, so it runs again each time OK is retried after that
         ' message.
         LmTabAction.OK()
 
         ' OK is refused only when protection is checked and the login or the password is empty.
-        If (CheckPassword.Checked = blnTrue) AndAlso (TextLogin.Text = "" Or TextPassword.Text = "") Then
+        If CheckPassword.Checked AndAlso (TextLogin.Text = "" Or TextPassword.Text = "") Then
             MsgBox(ResMan.GetString("RES_LOGINPASSWORD_EMPTY"), MsgBoxStyle.Exclamation, ResMan.GetString("RES_ERROR"))
             Exit Sub
         End If
@@ -167,7 +163,7 @@ Public Class FormPage
 
         ' An image is saved only if that mode is chosen and a file is named. Otherwise the file is
         ' cleared, which puts the page back in colour mode.
-        If RadioBkFilename.Checked = blnTrue And LmBackgroundFile.Text <> "" Then
+        If RadioBkFilename.Checked And LmBackgroundFile.Text <> "" Then
             page.BackgroundFile = LmBackgroundFile.Text
         Else
             page.BackgroundFile = ""
@@ -181,7 +177,7 @@ Public Class FormPage
             page.BorderStyle = 2
         End If
 
-        page.WindowModalState = CBool(CheckKeepBack.Checked)
+        page.WindowModalState = CheckKeepBack.Checked
         page.WindowMemoryState = CheckClosePage.Checked
 
         If m_kernel.IsApplicationOptionSet("SHOW_PAGEPASSWORD") = 1 Then
@@ -199,9 +195,7 @@ Public Class FormPage
     End Sub
 
     Private Sub ButColor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButColor.Click
-        Dim couleur As System.Drawing.Color = New System.Drawing.Color()
-
-        couleur = System.Drawing.Color.FromArgb(PanelColor.BackColor.R, PanelColor.BackColor.G, PanelColor.BackColor.B)
+        Dim couleur As System.Drawing.Color = System.Drawing.Color.FromArgb(PanelColor.BackColor.R, PanelColor.BackColor.G, PanelColor.BackColor.B)
         couleur = (New LMWebCreatorKernelRes5.Util).ChooseColor(m_kernel, Me, couleur)
         PanelColor.BackColor = couleur
 
@@ -288,11 +282,11 @@ Public Class FormPage
     End Sub
 
     Private Sub TextSessionTime_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TextSessionTime.Validating
-        Dim lAge As Object
+        Dim minutes As Object
         ' Any failure of CInt, whether from text that is not a number or from an overflow, jumps
         ' to the message below.
         On Error GoTo BAD_TEXT_SESSION_TIME
-        lAge = CInt(TextSessionTime.Text)
+        minutes = CInt(TextSessionTime.Text)
         Exit Sub
 BAD_TEXT_SESSION_TIME:
         Dim rep As Integer = MsgBox(ResMan.GetString("RES_GENERAL_BAD_SESSIONTIME"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
