@@ -1,9 +1,7 @@
 Imports System.Runtime.InteropServices
 Imports LMHypImageWRP5
 
-<ComClass("8419BD9E-008B-4a0b-B147-326143DCC9CB", _
-            "E916DB3C-1160-4668-8640-036E4B2A7E59", _
-            "8498C62D-09C7-4cb9-8845-927463804EF0")> _
+<ComClass(ComClass.ClassId, ComClass.InterfaceId, ComClass.EventsId)> _
 Public Class ComClass
 
     Public Const ClassId As String = "8419BD9E-008B-4a0b-B147-326143DCC9CB"
@@ -22,7 +20,7 @@ Public Class ComClass
         ' and "en"; shorter strings yield empty codes.
         f.lang = Mid(lang, 1, 2)
         f.slang = Mid(lang, 4, 2)
-        f.m_img.SetWindowOwner(CObj(f.Handle))
+        f.m_img.SetWindowOwner(f.Handle)
 
         ' Any result but OK, including closing the window, returns False.
         Execute = False

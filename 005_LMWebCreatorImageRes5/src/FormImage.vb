@@ -54,9 +54,9 @@ Public Class FormImage
         Dim tooltip As LMHypKernelWrp5.CLMToolTip
         Dim EventName() As String
         Dim EventDesc() As String
-        CType(m_img, LMHypImageWRP5.ILMImage).GetToolTip(tooltip)
-        CType(m_img, LMHypImageWRP5.ILMImage).GetEventsName(EventName)
-        CType(m_img, LMHypImageWRP5.ILMImage).GetEventsDescription(EventDesc)
+        m_img.GetToolTip(tooltip)
+        m_img.GetEventsName(EventName)
+        m_img.GetEventsDescription(EventDesc)
         LmTabAction.SetTabActionData(lang, Me.slang, m_kernel, m_img, "", _
                                         True, True, True, tooltip, EventName, EventDesc)
     End Sub
@@ -65,8 +65,8 @@ Public Class FormImage
         Dim lWidth, lheight As Integer
         Dim x, y As Long
 
-        CType(m_img, LMHypImageWRP5.ILMImage).GetDefaultWH(lWidth, lheight)
-        CType(m_kernel, LMHypKernelWrp5.ILMKernel).GetDefaultPosition(x, y, lWidth, lheight)
+        m_img.GetDefaultWH(lWidth, lheight)
+        m_kernel.GetDefaultPosition(x, y, lWidth, lheight)
         LmTabGeneral1.SetDefaultSizeAndPos(x, y, lWidth, lheight)
         LmTabGeneral1.SetKernel(m_kernel)
         LmTabGeneral1.SetObjet(m_img, "Img")
@@ -75,7 +75,7 @@ Public Class FormImage
     Private Sub FillBranchTab()
         LmTabBranch1.SetKernel(m_kernel)
         Dim locBranch As LMHypKernelWrp5.CLMBranch
-        CType(m_img, LMHypImageWRP5.ILMImage).GetBranch(0, locBranch)
+        m_img.GetBranch(0, locBranch)
         LmTabBranch1.SetBranch(locBranch)
     End Sub
 
@@ -88,26 +88,26 @@ Public Class FormImage
         Panel3.Height = Panel2.Height
         Panel2.AutoScroll = False
 
-        txtFilename.Text = CType(m_img, LMHypImageWRP5.ILMImage).Filename
-        chkKeepAspect.Checked = CType(m_img, LMHypImageWRP5.ILMImage).IsAspectRatio
+        txtFilename.Text = m_img.Filename
+        chkKeepAspect.Checked = m_img.IsAspectRatio
         ' A compression of 0 means the image uses the global rate. The control shows that rate but
         ' stays disabled.
         ' The radio is set first: setting the value writes the rate back as the checked radio says.
-        If CType(m_img, LMHypImageWRP5.ILMImage).Compression = 0 Then
+        If m_img.Compression = 0 Then
             radPreference.Checked = True
-            CType(m_img, LMHypImageWRP5.ILMImage).GetGlobalCompression(lGlobalCompression)
+            m_img.GetGlobalCompression(lGlobalCompression)
             nudCompRate.Value = lGlobalCompression
             nudCompRate.Enabled = False
         Else
             radDefineComp.Checked = True
-            nudCompRate.Value = CType(m_img, LMHypImageWRP5.ILMImage).Compression
+            nudCompRate.Value = m_img.Compression
         End If
-        CType(m_img, LMHypImageWRP5.ILMImage).GetNColors(lNcolors)
+        m_img.GetNColors(lNcolors)
         lblNcolors.Text = lNcolors
-        CType(m_img, LMHypImageWRP5.ILMImage).GetWHBitmap(lWidth, lHeight)
+        m_img.GetWHBitmap(lWidth, lHeight)
         lblHeight.Text = lHeight
         lblWidth.Text = lWidth
-        CType(m_img, LMHypImageWRP5.ILMImage).GetTimeAndSizeInfo(lSize, lSizeWithCompression, lTime)
+        m_img.GetTimeAndSizeInfo(lSize, lSizeWithCompression, lTime)
         lblDownloadTime.Text = lTime & " " & ResMan.GetString("SEC_string")
         ' Bytes are shown as rounded KB; for example, 1500 bytes gives 1500/1024 + 0.5 = 1.96,
         ' which displays as 2 KB.
@@ -149,7 +149,7 @@ Public Class FormImage
 
         ' m_kernel comes from the image. It must be fetched before OpenFile and the Fill methods,
         ' which all use it.
-        CType(m_img, LMHypImageWRP5.ILMImage).GetKernel(m_kernel)
+        m_img.GetKernel(m_kernel)
         OpenFile.m_kernel = m_kernel
         FillImageTab()
         FillGeneralTab()
@@ -166,11 +166,11 @@ Public Class FormImage
         ' This records whether the image had no file before the pick. Only a first pick resets
         ' size and position to the defaults, so a placed picture keeps its layout when it is
         ' replaced.
-        If (CType(m_img, LMHypImageWRP5.ILMImage).Filename = "") Then
+        If (m_img.Filename = "") Then
             locDefaultSize = True
         End If
         Dim nbrSel As Byte
-        CType(m_img, LMHypImageWRP5.ILMImage).ChooseFromTemplate(nbrSel)
+        m_img.ChooseFromTemplate(nbrSel)
         ' When nbrSel is 0, nothing is refreshed.
         If nbrSel <> 0 Then
             FillImageTab()
@@ -186,24 +186,24 @@ Public Class FormImage
         Dim aY As Long
         Dim lWidth As Long
         Dim lheight As Long
-        CType(m_img, LMHypImageWRP5.ILMImage).GetDefaultWH(lWidth, lheight)
+        m_img.GetDefaultWH(lWidth, lheight)
         ' The default size is read first and passed in here along with the position.
-        CType(m_kernel, LMHypKernelWrp5.ILMKernel).GetDefaultPosition(aX, aY, lWidth, lheight)
+        m_kernel.GetDefaultPosition(aX, aY, lWidth, lheight)
         ' The General tab and the image are both updated, so the two agree.
         LmTabGeneral1.ModifyObjectSizeAndPos(aX, aY, lWidth, lheight)
-        CType(m_img, LMHypImageWRP5.ILMImage).x = aX
-        CType(m_img, LMHypImageWRP5.ILMImage).y = aY
-        CType(m_img, LMHypImageWRP5.ILMImage).w = lWidth
-        CType(m_img, LMHypImageWRP5.ILMImage).h = lheight
+        m_img.x = aX
+        m_img.y = aY
+        m_img.w = lWidth
+        m_img.h = lheight
     End Sub
 
     Private Sub butFNSelUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butFNSelUp.Click
         Dim locDefaultSize As Boolean
-        If (CType(m_img, LMHypImageWRP5.ILMImage).Filename = "") Then
+        If (m_img.Filename = "") Then
             locDefaultSize = True
         End If
         txtFilename.Text = OpenFile.GetImageFile(Me, txtFilename.Text, True)
-        CType(m_img, LMHypImageWRP5.ILMImage).Filename = txtFilename.Text
+        m_img.Filename = txtFilename.Text
         FillImageTab()
         If (locDefaultSize) Then
             UpdateSizeTabGeneral()
@@ -216,13 +216,13 @@ Public Class FormImage
         Dim infImg As ImageInfo
 
         infImg = New ImageInfo()
-        infImg.Filename = CType(m_img, LMHypImageWRP5.ILMImage).Filename
-        infImg.Proportional = CType(m_img, LMHypImageWRP5.ILMImage).IsAspectRatio
-        infImg.Rotation = CType(m_img, LMHypImageWRP5.ILMImage).Rotation
-        CType(m_img, LMHypImageWRP5.ILMImage).GetTransColor(infImg.R, infImg.G, infImg.B, infImg.Invisible)
-        CType(m_img, LMHypImageWRP5.ILMImage).GetCropRgn(infImg.cropLeft, infImg.cropTop, infImg.cropRight, infImg.cropBottom)
-        infImg.FlipHorz = CType(m_img, LMHypImageWRP5.ILMImage).FlipHorz
-        infImg.FlipVert = CType(m_img, LMHypImageWRP5.ILMImage).FlipVert
+        infImg.Filename = m_img.Filename
+        infImg.Proportional = m_img.IsAspectRatio
+        infImg.Rotation = m_img.Rotation
+        m_img.GetTransColor(infImg.R, infImg.G, infImg.B, infImg.Invisible)
+        m_img.GetCropRgn(infImg.cropLeft, infImg.cropTop, infImg.cropRight, infImg.cropBottom)
+        infImg.FlipHorz = m_img.FlipHorz
+        infImg.FlipVert = m_img.FlipVert
         frmAspect = New FormImageSetup
         ' FormImageSetup works on arrays, so one element is used for this single image.
         ReDim Preserve frmAspect.imgInfo(0)
@@ -231,14 +231,14 @@ Public Class FormImage
         frmAspect.tabNames(0) = ResMan.GetString("RES_TABIMAGE")
         ' Changes reach the image only on OK. Cancel leaves every aspect setting as it was.
         If frmAspect.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-            CType(m_img, LMHypImageWRP5.ILMImage).IsAspectRatio = infImg.Proportional
-            CType(m_img, LMHypImageWRP5.ILMImage).Rotation = infImg.Rotation
-            CType(m_img, LMHypImageWRP5.ILMImage).SetTransColor(infImg.R, infImg.G, infImg.B, infImg.Invisible)
-            CType(m_img, LMHypImageWRP5.ILMImage).SetCropRgn(infImg.cropLeft, infImg.cropTop, infImg.cropRight, infImg.cropBottom)
-            CType(m_img, LMHypImageWRP5.ILMImage).FlipHorz = infImg.FlipHorz
-            CType(m_img, LMHypImageWRP5.ILMImage).FlipVert = infImg.FlipVert
+            m_img.IsAspectRatio = infImg.Proportional
+            m_img.Rotation = infImg.Rotation
+            m_img.SetTransColor(infImg.R, infImg.G, infImg.B, infImg.Invisible)
+            m_img.SetCropRgn(infImg.cropLeft, infImg.cropTop, infImg.cropRight, infImg.cropBottom)
+            m_img.FlipHorz = infImg.FlipHorz
+            m_img.FlipVert = infImg.FlipVert
             ' This is called once, after all the aspect properties are set.
-            CType(m_img, LMHypImageWRP5.ILMImage).SetImageAfterConfigure()
+            m_img.SetImageAfterConfigure()
             UpdatePreview()
         End If
         frmAspect.Dispose()
@@ -246,7 +246,7 @@ Public Class FormImage
 
     Private Sub chkKeepAspect_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkKeepAspect.CheckedChanged
         If m_blnInitDone = False Then Return
-        CType(m_img, LMHypImageWRP5.ILMImage).IsAspectRatio = chkKeepAspect.Checked
+        m_img.IsAspectRatio = chkKeepAspect.Checked
         UpdatePreview()
     End Sub
 
@@ -255,21 +255,21 @@ Public Class FormImage
         ' Both radio handlers fire on a switch, so the one being unchecked returns early.
         If radPreference.Checked = False Then Return
         Dim lGlobalCompression As Integer
-        CType(m_img, LMHypImageWRP5.ILMImage).GetGlobalCompression(lGlobalCompression)
+        m_img.GetGlobalCompression(lGlobalCompression)
         nudCompRate.Value = lGlobalCompression
         nudCompRate.Enabled = False
-        CType(m_img, LMHypImageWRP5.ILMImage).Compression = 0
+        m_img.Compression = 0
     End Sub
 
     Private Sub radDefineComp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radDefineComp.CheckedChanged
         If m_blnInitDone = False Then Return
         If radDefineComp.Checked = False Then Return
         Dim lGlobalCompression As Integer
-        CType(m_img, LMHypImageWRP5.ILMImage).GetGlobalCompression(lGlobalCompression)
+        m_img.GetGlobalCompression(lGlobalCompression)
         nudCompRate.Value = lGlobalCompression
         nudCompRate.Enabled = True
         ' Switching to a custom rate starts from the current global value.
-        CType(m_img, LMHypImageWRP5.ILMImage).Compression = lGlobalCompression
+        m_img.Compression = lGlobalCompression
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
@@ -288,7 +288,7 @@ Public Class FormImage
         ' Paint can run before the image is assigned.
         If m_img Is Nothing Then Return
         If chkPreview.Checked = True Then
-            CType(m_img, LMHypImageWRP5.ILMImage).DrawInWindow(Panel3.Handle)
+            m_img.DrawInWindow(Panel3.Handle)
         End If
     End Sub
 
@@ -297,25 +297,24 @@ Public Class FormImage
     ''' make. It has no init guard, only the m_img check. With the preference radio set, it writes 0
     ''' so the image keeps following the global rate.
     ''' </summary>
-    Private Sub nudCompRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCompRate.ValueChanged
-        Dim tmp As Boolean = True
-        Dim l As Integer
+    Private Sub nudCompRate_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudCompRate.ValueChanged
         Dim lSize As Integer
+        Dim lSizeWithCompression As Integer
         Dim lTime As Integer
         If m_img Is Nothing Then Return
-        If radPreference.Checked = tmp Then
-            CType(m_img, LMHypImageWRP5.ILMImage).Compression = 0
+        If radPreference.Checked Then
+            m_img.Compression = 0
         Else
-            CType(m_img, LMHypImageWRP5.ILMImage).Compression = CInt(nudCompRate.Value)
+            m_img.Compression = CInt(nudCompRate.Value)
         End If
-        CType(m_img, LMHypImageWRP5.ILMImage).GetTimeAndSizeInfo(l, lSize, lTime)
-        lblSizeWithCompression.Text = CInt(lSize / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
+        m_img.GetTimeAndSizeInfo(lSize, lSizeWithCompression, lTime)
+        lblSizeWithCompression.Text = CInt(lSizeWithCompression / 1024 + 0.5) & " " & ResMan.GetString("KB_string")
         lblDownloadTime.Text = lTime & " " & ResMan.GetString("SEC_string")
     End Sub
 
     Private Sub SetTitle()
         ' m_title is captured once, so repeated calls do not stack name suffixes.
-        Text = m_title & " (" & CType(m_img, LMHypImageWRP5.ILMImage).ObjectName & ")"
+        Text = m_title & " (" & m_img.ObjectName & ")"
     End Sub
 
     Private Sub HelpDlg()
@@ -329,7 +328,7 @@ Public Class FormImage
             LmTabBranch1.Help()
         Else
             ' Any other tab, the image tab included, falls back to the kernel help.
-            CType(m_kernel, LMHypKernelWrp5.ILMKernel).Help(26)
+            m_kernel.Help(26)
         End If
     End Sub
 
