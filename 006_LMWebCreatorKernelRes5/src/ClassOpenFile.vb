@@ -9,7 +9,6 @@ Public Class ClassOpenFile
 
        Public Function GetImageFiles(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal allowMulti As Boolean, ByVal SameScnDrive As Boolean) As String()
 
-		Const bSameDrive As Boolean = True
 		Dim ret As String() 'im Kernel intern den pfad auslesen und setzen, der letzte pfad des users
 		Dim sPath As String
 
@@ -22,14 +21,13 @@ Public Class ClassOpenFile
 		m_kernel.SetOpenFileInitialDirectory("Path_Images", ret(0))
            ' A result of 0 from ValidateOFNScnDrive rejects the whole selection, so Nothing is
            ' returned even though files were chosen.
-           If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, -1) = 0 Then Return Nothing
+           If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, -1) = 0 Then Return Nothing
 		Return ret
 
 	End Function
 
 	Public Function GetImageFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
 
-		Const bSameDrive As Boolean = True
 		Dim ret() As String
 		Dim sPath As String
 
@@ -41,7 +39,7 @@ Public Class ClassOpenFile
 		m_kernel.SetOpenFileInitialDirectory("Path_Images", ret(0))
 		' When the drive check fails, the caller's Filename is returned unchanged, so a
 		' rejected choice leaves the previous value in place.
-		If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+		If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 
            Return ret(0)
 
@@ -49,7 +47,6 @@ Public Class ClassOpenFile
 
 	Public Function GetSoundFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
 
-		Const bSameDrive As Boolean = True
 		Dim ret() As String
 		Dim sPath As String
 
@@ -59,14 +56,13 @@ Public Class ClassOpenFile
 		ret(0) = OpenFile.GetSoundFile(parent, "", sPath)
 		If ret(0) Is Nothing Then Return Filename
            m_kernel.SetOpenFileInitialDirectory("Path_Sounds", ret(0))
-           If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+           If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 
 	End Function
 
 	Public Function GetAnimFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
 
-		Const bSameDrive As Boolean = True
 		Dim ret() As String
            Dim sPath As String
 
@@ -76,14 +72,13 @@ Public Class ClassOpenFile
 		ret(0) = OpenFile.GetAnimFile(parent, "", sPath)
 		If ret(0) Is Nothing Then Return Filename
            m_kernel.SetOpenFileInitialDirectory("Path_Animations", ret(0))
-           If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+           If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 
 	End Function
 
        Public Function GetFlashFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
 
-           Const bSameDrive As Boolean = True
            Dim ret() As String
            Dim sPath As String
 
@@ -99,7 +94,7 @@ Public Class ClassOpenFile
            'neuen pfad setzen
            m_kernel.SetOpenFileInitialDirectory("Path_Flash", ret(0))
 
-           If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+           If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 
            Return ret(0)
 
@@ -107,7 +102,6 @@ Public Class ClassOpenFile
 
 	Public Function GetLinkFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
 
-		Const bSameDrive As Boolean = True
 		Dim ret() As String
 		Dim sPath As String
 
@@ -119,7 +113,7 @@ Public Class ClassOpenFile
 		ReDim ret(0)
 		ret(0) = OpenFile.GetLinkFile(parent, "", sPath)
 		If ret(0) Is Nothing Then Return Filename
-		If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+		If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 
 	End Function
@@ -142,7 +136,6 @@ Public Class ClassOpenFile
 
 	Public Function GetPageFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
 
-		Const bSameDrive As Boolean = True
 		Dim ret() As String
 		Dim sPath As String
 
@@ -152,13 +145,12 @@ Public Class ClassOpenFile
 		ReDim ret(0)
 		ret(0) = OpenFile.GetPageFile(parent, "", sPath)
 		If ret(0) Is Nothing Then Return Filename
-		If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+		If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 
 	End Function
 
 	Public Function GetExeFile(ByVal parent As System.Windows.Forms.IWin32Window, ByRef Filename As String, ByVal SameScnDrive As Boolean) As String
-		Const bSameDrive As Boolean = True
 		Dim ret() As String
            Dim sPath As String
 
@@ -168,7 +160,7 @@ Public Class ClassOpenFile
 		ret(0) = OpenFile.GetExeFile(parent, "", sPath)
 		If ret(0) Is Nothing Then Return Filename
            m_kernel.SetOpenFileInitialDirectory("Path_Exe", ret(0))
-           If SameScnDrive = bSameDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
+           If SameScnDrive Then If m_kernel.ValidateOFNScnDrive(ret, 0) = 0 Then Return Filename
 		Return ret(0)
 	End Function
 

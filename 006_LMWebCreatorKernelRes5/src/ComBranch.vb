@@ -1,10 +1,9 @@
 Imports LMHypKernelWrp5
 
 ''' <summary>
-''' These GUIDs must match ClassId, InterfaceId and EventsId below; changing any of them breaks
-''' COM clients built against the old ones.
+''' Changing ClassId, InterfaceId or EventsId breaks COM clients built against the old ones.
 ''' </summary>
-<ComClass("F5BD36D1-CE45-4d76-B3A3-D30760B1B6E9", "FFDC3533-A7F1-411b-AE8D-9E25E168B87B", "D58AEBD8-6E09-451f-8D43-752A59CF1DE9")> _
+<ComClass(ComBranch.ClassId, ComBranch.InterfaceId, ComBranch.EventsId)> _
 Public Class ComBranch
 
     Public Const ClassId As String = "F5BD36D1-CE45-4d76-B3A3-D30760B1B6E9"

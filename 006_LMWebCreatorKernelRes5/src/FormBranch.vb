@@ -36,7 +36,7 @@ Public Class FormBranch
         HelpDlg()
     End Sub
 
-    Private Sub FormBranchRetCode_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+    Private Sub FormBranch_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
         HelpDlg()
     End Sub
 

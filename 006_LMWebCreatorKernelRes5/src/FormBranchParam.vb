@@ -131,10 +131,10 @@ Public Class FormBranchParam
             txtParameter.Text = m_branch.Parameter
         Else
             panOther.BringToFront()
-            Dim C5DDE As New CLMDDE 'To find DDE actions
+            Dim dde As New CLMDDE 'To find DDE actions
 
             'Only Available Actions can be proposed for DDE
-            C5DDE.GetActionName(m_branch.LinkTo, actions)
+            dde.GetActionName(m_branch.LinkTo, actions)
 
             For i = 0 To UBound(actions)
                 cboActions.Items.Add(actions(i))
@@ -143,12 +143,11 @@ Public Class FormBranchParam
             cboActions.Text = m_branch.Parameter
         End If
 
-        ' These are ShowWindow values: 6 minimized, 3 maximized. Any other stored value shows as
-        ' normal and is saved back as 1.
+        ' Any other stored value shows as normal and is saved back as SW_NORMAL.
         Select Case m_branch.CmdShow
-            Case 6
+            Case VBHelpers.SW_MINIMIZE
                 radMinimized.Checked = True
-            Case 3
+            Case VBHelpers.SW_MAXIMIZE
                 radMaximized.Checked = True
             Case Else
                 radNormal.Checked = True
@@ -242,8 +241,7 @@ Public Class FormBranchParam
         End If
     End Sub
     Private Sub butDelLink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDelLink.Click
-        ' 36 is Yes/No buttons (4) plus the question icon (32).
-        If (MsgBox(ResMan.GetString("RES_BRANCH_CONFIRM_DELETE"), 36, ResMan.GetString("RES_WARNING")) = vbYes) Then
+        If (MsgBox(ResMan.GetString("RES_BRANCH_CONFIRM_DELETE"), MsgBoxStyle.YesNo + MsgBoxStyle.Question, ResMan.GetString("RES_WARNING")) = vbYes) Then
 
             Dim i As Integer
             i = lbLinks.SelectedIndex
@@ -302,13 +300,13 @@ Public Class FormBranchParam
         End If
 
         If radMinimized.Checked Then
-            m_branch.CmdShow = 6
+            m_branch.CmdShow = VBHelpers.SW_MINIMIZE
         End If
         If radNormal.Checked Then
-            m_branch.CmdShow = 1
+            m_branch.CmdShow = VBHelpers.SW_NORMAL
         End If
         If radMaximized.Checked Then
-            m_branch.CmdShow = 3
+            m_branch.CmdShow = VBHelpers.SW_MAXIMIZE
         End If
 
         'Priority
@@ -349,7 +347,7 @@ Public Class FormBranchParam
     Private Sub ButHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButHelp.Click
         HelpDlg()
     End Sub
-    Private Sub FormBranchRetCode_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+    Private Sub FormBranchParam_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
         HelpDlg()
     End Sub
 End Class

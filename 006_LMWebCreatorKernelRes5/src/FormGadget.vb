@@ -43,7 +43,7 @@ Partial Public Class FormGadget
 	Private Sub ButHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButHelp.Click
 		HelpDlg()
 	End Sub
-	Private Sub FormBranchRetCode_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+	Private Sub FormGadget_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
 		HelpDlg()
 	End Sub
 

@@ -48,36 +48,36 @@ Public Class FormURL
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Private Sub FillControls()
         ' Test that it's a valid URL (valid protocol eg http:// or ftp://
-        If UCase(Mid(CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo, 1, 7)) <> "HTTP://" And _
-         UCase(Mid(CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo, 1, 8)) <> "HTTPS://" And _
-         UCase(Mid(CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo, 1, 11)) <> "JAVASCRIPT:" And _
-         UCase(Mid(CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo, 1, 6)) <> "FTP://" Then
+        If UCase(Mid(m_branch.LinkTo, 1, 7)) <> "HTTP://" And _
+         UCase(Mid(m_branch.LinkTo, 1, 8)) <> "HTTPS://" And _
+         UCase(Mid(m_branch.LinkTo, 1, 11)) <> "JAVASCRIPT:" And _
+         UCase(Mid(m_branch.LinkTo, 1, 6)) <> "FTP://" Then
             ' An empty LinkTo or an unrecognised prefix leaves every control at its designer
             ' state: same window selected, all options checked, empty address box.
             Exit Sub
         End If
 
         ' Initialise variables
-        txtURL.Text = CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo
-        txtWindowName.Text = CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserWindowName
+        txtURL.Text = m_branch.LinkTo
+        txtWindowName.Text = m_branch.BrowserWindowName
         ' Open in new Window or not?
-        radNewWindow.Checked() = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserOpenInNewWindow <> 0)
+        radNewWindow.Checked() = (m_branch.BrowserOpenInNewWindow <> 0)
         ' Setting radNewWindow.Checked above raises the CheckedChanged handlers, which enable the
         ' panel and reset the options to defaults. The branch values below must be applied after
         ' that, or they would be overwritten.
         If radNewWindow.Checked Then
-            chkDimension.Checked = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserSetDefaultWH <> 0)
+            chkDimension.Checked = (m_branch.BrowserSetDefaultWH <> 0)
             ' When unchecked, the size boxes keep the 640 and 480 written by the defaults, and
             ' they are disabled.
             If chkDimension.Checked Then
-                txtWidth.Text = CStr(CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserW)
-                txtHeight.Text = CStr(CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserH)
+                txtWidth.Text = CStr(m_branch.BrowserW)
+                txtHeight.Text = CStr(m_branch.BrowserH)
             End If
-            chkResizable.Checked() = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserResizeEnable <> 0)
-            chkMenuBar.Checked() = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserMenuBar <> 0)
-            chkToolBar.Checked() = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserToolBar <> 0)
-            chkStatusBar.Checked() = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserStatus <> 0)
-            chkScrollbars.Checked() = (CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserScrollBar <> 0)
+            chkResizable.Checked() = (m_branch.BrowserResizeEnable <> 0)
+            chkMenuBar.Checked() = (m_branch.BrowserMenuBar <> 0)
+            chkToolBar.Checked() = (m_branch.BrowserToolBar <> 0)
+            chkStatusBar.Checked() = (m_branch.BrowserStatus <> 0)
+            chkScrollbars.Checked() = (m_branch.BrowserScrollBar <> 0)
         Else
             ' Initialise checkboxes with default values
             FillControlsWithDefaultValues()
@@ -140,24 +140,24 @@ Public Class FormURL
         ' on this flag.
         blnOkPressed = True
         ' Initialise the branch
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).GadgetID = 0
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).LinkTo = txtURL.Text
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserWindowName() = txtWindowName.Text
+        m_branch.GadgetID = 0
+        m_branch.LinkTo = txtURL.Text
+        m_branch.BrowserWindowName() = txtWindowName.Text
         ' CByte(True) is 255 and CByte(False) is 0. FillControls tests for <> 0, so both
         ' directions agree.
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserOpenInNewWindow() = CByte(radNewWindow.Checked)
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserSetDefaultWH() = CByte(chkDimension.Checked)
+        m_branch.BrowserOpenInNewWindow() = CByte(radNewWindow.Checked)
+        m_branch.BrowserSetDefaultWH() = CByte(chkDimension.Checked)
         If chkDimension.Checked Then
             ' This parse repeats the one above and cannot fail here. When unchecked, BrowserW and
             ' BrowserH keep their earlier values on the branch.
-            CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserW() = CInt(txtWidth.Text)
-            CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserH() = CInt(txtHeight.Text)
+            m_branch.BrowserW() = CInt(txtWidth.Text)
+            m_branch.BrowserH() = CInt(txtHeight.Text)
         End If
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserResizeEnable() = CByte(chkResizable.Checked)
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserMenuBar() = CByte(chkMenuBar.Checked)
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserToolBar() = CByte(chkToolBar.Checked)
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserStatus() = CByte(chkStatusBar.Checked)
-        CType(m_branch, LMHypKernelWrp5.ILMBranch).BrowserScrollBar() = CByte(chkScrollbars.Checked)
+        m_branch.BrowserResizeEnable() = CByte(chkResizable.Checked)
+        m_branch.BrowserMenuBar() = CByte(chkMenuBar.Checked)
+        m_branch.BrowserToolBar() = CByte(chkToolBar.Checked)
+        m_branch.BrowserStatus() = CByte(chkStatusBar.Checked)
+        m_branch.BrowserScrollBar() = CByte(chkScrollbars.Checked)
         Me.Close()
     End Sub
     ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
@@ -241,7 +241,7 @@ Public Class FormURL
         HelpDlg()
     End Sub
 
-    Private Sub FormBranchRetCode_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
+    Private Sub FormURL_HelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
         HelpDlg()
     End Sub
 

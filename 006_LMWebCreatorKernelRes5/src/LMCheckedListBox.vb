@@ -150,7 +150,7 @@ Public Class LMCheckedListBox
     End Function
 
     Private Sub LMCheckedListBox_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles MyBase.DrawItem
-        Dim keys As Object
+        Dim checkColumnWidth As Object
         Dim buttonSize As Object
         Dim checked As Boolean
         Dim textFont As System.Drawing.Font
@@ -186,11 +186,11 @@ Public Class LMCheckedListBox
 
         ddx = e.Bounds.Height - 2 '18 default height is 16
 
-        keys = 40 'x pos for button
+        checkColumnWidth = 40 'x pos for button
         buttonSize = 10 'width height for button
         ' The 10-pixel box is centred in the 40-pixel left column: (40 - 10) / 2 = 15, and an
         ' 18-pixel row gives a vertical offset of 4.
-        dx = e.Bounds.X + (keys - buttonSize) / 2
+        dx = e.Bounds.X + (checkColumnWidth - buttonSize) / 2
         dy = e.Bounds.Y + (e.Bounds.Height - buttonSize) / 2
         ' These values are kept for the hit test in MouseUp; cy is taken from the top of the row.
         cx = dx
@@ -222,7 +222,7 @@ Public Class LMCheckedListBox
         End If
 
         ' The icon starts right after the 40-pixel checkbox column.
-        dx = e.Bounds.X + keys
+        dx = e.Bounds.X + checkColumnWidth
         dy = e.Bounds.Y + 1
         img = m_images(Me.Items(e.Index) + 1)
 

@@ -83,10 +83,10 @@ Partial Public Class LMTabAction
             If m_LastObjectName <> m_object.ObjectName Then
                 RenameObjectNameInTab(m_object.ObjectName)
                 m_LastObjectName = m_object.ObjectName
-                Me.lblTitreRollOVer.Text = m_textroolover & " " & m_object.ObjectName
+                Me.lblTitreRollOVer.Text = m_textrollover & " " & m_object.ObjectName
             End If
         Else
-            Me.lblTitreRollOVer.Text = m_textroolover & " " & m_object.ObjectName
+            Me.lblTitreRollOVer.Text = m_textrollover & " " & m_object.ObjectName
             FillControls(m_EnableToolTip, m_EnableRollOver, m_EnableEventAction)
             lbRollOver.ItemsClear()
 
@@ -428,7 +428,6 @@ Partial Public Class LMTabAction
         m_tooltip.GetBackgroundColor(red, green, blue, OSD)
 
         _color = Color.FromArgb(red, green, blue)
-        Dim util As New LMUtilCOM5.CLMUtil
         _color = KernelUtil.ChooseColor(m_kernel, Me.ParentForm, _color)
         ' The chosen colour is written back unconditionally, and OSD is passed through unchanged.
         m_tooltip.SetBackgroundColor(_color.R, _color.G, _color.B, OSD)

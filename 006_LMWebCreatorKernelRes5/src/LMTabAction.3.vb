@@ -3,12 +3,6 @@ Imports LMHypKernelWrp5
 Partial Public Class LMTabAction
     Inherits System.Windows.Forms.UserControl
 
-
-#Region "member of LMTabAction"
-
-
-#End Region
-
     Private Sub cbEAActions_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbEAActions.SelectedIndexChanged
         ' Add is enabled only while an event, an object and an action are all selected.
         If cbEAEvents.SelectedIndex >= 0 And cbEAObjects.SelectedIndex >= 0 And cbEAActions.SelectedIndex >= 0 Then

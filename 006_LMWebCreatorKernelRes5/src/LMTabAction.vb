@@ -59,7 +59,7 @@ Partial Public Class LMTabAction
     Private m_EnableRollOver As Boolean
     Private m_EnableEventAction As Boolean
     Private m_blnInitDone As Boolean = False
-    Private m_textroolover As String
+    Private m_textrollover As String
     ''' <summary>
     ''' Me.GetType() resolves to the runtime type, so a derived control searches its own assembly
     ''' for these resources. A missing resource fails when a string is looked up, not here.
@@ -82,7 +82,7 @@ Partial Public Class LMTabAction
         InitializeComponent()
         ' Must follow InitializeComponent, because lblTitreRollOVer is Nothing until then. This
         ' keeps the caption the designer gave the rollover label.
-        m_textroolover = lblTitreRollOVer.Text
+        m_textrollover = lblTitreRollOVer.Text
     End Sub
 
     'Klassenüberschreibungen zum Bereinigen der Komponentenliste.

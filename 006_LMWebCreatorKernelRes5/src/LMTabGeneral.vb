@@ -183,9 +183,9 @@ Public Class LMTabGeneral
         Exit Sub
 err_txtWidth_validating:
         valid = MsgBox(ResMan.GetString("RES_GENERAL_BAD_WIDTH"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
-        ' 2 is the Cancel button. Cancel undoes the last edit and lets focus leave, while OK keeps
-        ' focus in the box until the value converts.
-        If valid = 2 Then
+        ' Cancel undoes the last edit and lets focus leave, while OK keeps focus in the box until
+        ' the value converts.
+        If valid = MsgBoxResult.Cancel Then
             txtWidth.Undo()
         Else
             e.Cancel = True
@@ -199,7 +199,7 @@ err_txtWidth_validating:
         Exit Sub
 err_txtHeight_validating:
         valid = MsgBox(ResMan.GetString("RES_GENERAL_BAD_HEIGHT"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
-        If valid = 2 Then
+        If valid = MsgBoxResult.Cancel Then
             txtHeight.Undo()
         Else
             e.Cancel = True
@@ -213,7 +213,7 @@ err_txtHeight_validating:
         Exit Sub
 err_txtTop_validating:
         valid = MsgBox(ResMan.GetString("RES_GENERAL_BAD_TOP"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
-        If valid = 2 Then
+        If valid = MsgBoxResult.Cancel Then
             txtTop.Undo()
         Else
             e.Cancel = True
@@ -227,7 +227,7 @@ err_txtTop_validating:
         Exit Sub
 err_txtLeft_validating:
         valid = MsgBox(ResMan.GetString("RES_GENERAL_BAD_LEFT"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
-        If valid = 2 Then
+        If valid = MsgBoxResult.Cancel Then
             txtLeft.Undo()
         Else
             e.Cancel = True
@@ -285,7 +285,7 @@ err_txtLeft_validating:
         Exit Sub
 err_txtApDelay_validating:
         valid = MsgBox(ResMan.GetString("RES_GENERAL_BAD_APP_DELAY"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
-        If valid = 2 Then
+        If valid = MsgBoxResult.Cancel Then
             txtApparitionDelay.Undo()
         Else
             e.Cancel = True
@@ -299,7 +299,7 @@ err_txtApDelay_validating:
         Exit Sub
 err_txtDispDelay_validating:
         valid = MsgBox(ResMan.GetString("RES_GENERAL_BAD_DISP_DELAY"), MsgBoxStyle.Exclamation + MsgBoxStyle.OKCancel, ResMan.GetString("RES_ERROR"))
-        If valid = 2 Then
+        If valid = MsgBoxResult.Cancel Then
             txtDisparitionDelay.Undo()
         Else
             e.Cancel = True

@@ -4,12 +4,12 @@ Imports LMScriptParserPrj
 Public Class Util
     Public Function ChooseColor(ByRef kernel As CLMKernel, ByVal parent As System.Windows.Forms.Form, ByVal col As System.Drawing.Color) As System.Drawing.Color
         Dim arr As Array
-        Dim ofd As New System.Windows.Forms.ColorDialog
-        ofd.AllowFullOpen = True
-        ofd.AnyColor = True
-        ofd.Color = col
+        Dim colorDialog As New System.Windows.Forms.ColorDialog
+        colorDialog.AllowFullOpen = True
+        colorDialog.AnyColor = True
+        colorDialog.Color = col
         kernel.GetCustomColors(arr)
-        With ofd
+        With colorDialog
             .CustomColors = arr
             ' Custom colors are stored back only on OK, so cancelling keeps the kernel's saved
             ' set.
@@ -18,8 +18,8 @@ Public Class Util
             End If
         End With
         ' Read before Dispose; after Cancel this is still col.
-        ChooseColor = ofd.Color
-        ofd.Dispose()
+        ChooseColor = colorDialog.Color
+        colorDialog.Dispose()
 
     End Function
 End Class

@@ -117,7 +117,7 @@ Public Class LMTabBranch
         m_branch.LinkTo = ""
         m_branch.GadgetID = 0
         m_branch.BrowserOpenInNewWindow = 0
-        m_branch.CmdShow = 1
+        m_branch.CmdShow = VBHelpers.SW_NORMAL
         m_branch.IsProgDependant = 0
         m_branch.IsCloseApp = 0
     End Sub
@@ -167,12 +167,12 @@ Public Class LMTabBranch
     ''' validation, so focus can still leave the box.
     ''' </summary>
     Private Sub txtDelay_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtDelay.Validating
-        On Error GoTo e
+        On Error GoTo err_txtDelay_validating
         Dim sngValue As Single
         sngValue = CType(txtDelay.Text, Single)
         m_branch.delay = sngValue
         Exit Sub
-e:
+err_txtDelay_validating:
         txtDelay.Text = m_branch.delay
     End Sub
 
