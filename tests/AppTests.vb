@@ -92,7 +92,7 @@ Public Class AppTests
         Driver.OnNextDialog(Sub(dlg)
                                 Driver.Find(Of CheckBox)(dlg, "CheckRecentlyUsedFile").Checked = True
                                 Driver.Find(Of NumericUpDown)(dlg, "NumericUpDownUsedFile").Value = 8
-                                Driver.Find(Of CheckBox)(dlg, "CheckAutomticSave").Checked = False
+                                Driver.Find(Of CheckBox)(dlg, "CheckAutomaticSave").Checked = False
                                 Driver.Find(Of CheckBox)(dlg, "CheckGridVisible").Checked = True
                                 Driver.Find(Of CheckBox)(dlg, "CheckGridActive").Checked = False
                                 Driver.Find(Of TextBox)(dlg, "TextGridW").Text = "1"

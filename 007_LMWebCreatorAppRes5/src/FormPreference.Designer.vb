@@ -28,7 +28,7 @@ Partial Class FormPreference
     Friend WithEvents TabMiscellaneous As System.Windows.Forms.TabPage
 	Friend WithEvents CheckShowEffect As System.Windows.Forms.CheckBox
 	Friend WithEvents CheckAutoLink As System.Windows.Forms.CheckBox
-	Friend WithEvents CheckAutomticSave As System.Windows.Forms.CheckBox
+	Friend WithEvents CheckAutomaticSave As System.Windows.Forms.CheckBox
 	Friend WithEvents NumericUpDownUsedFile As System.Windows.Forms.NumericUpDown
 	Friend WithEvents CheckRecentlyUsedFile As System.Windows.Forms.CheckBox
 	Friend WithEvents TabGrid As System.Windows.Forms.TabPage
@@ -69,7 +69,7 @@ Partial Class FormPreference
         Me.CheckRecentlyUsedFile = New System.Windows.Forms.CheckBox
         Me.Label1 = New System.Windows.Forms.Label
         Me.NumericUpDownUsedFile = New System.Windows.Forms.NumericUpDown
-        Me.CheckAutomticSave = New System.Windows.Forms.CheckBox
+        Me.CheckAutomaticSave = New System.Windows.Forms.CheckBox
         Me.TabGrid = New System.Windows.Forms.TabPage
         Me.CheckGridVisible = New System.Windows.Forms.CheckBox
         Me.CheckGridActive = New System.Windows.Forms.CheckBox
@@ -122,7 +122,7 @@ Partial Class FormPreference
         Me.TabMiscellaneous.Controls.Add(Me.CheckRecentlyUsedFile)
         Me.TabMiscellaneous.Controls.Add(Me.Label1)
         Me.TabMiscellaneous.Controls.Add(Me.NumericUpDownUsedFile)
-        Me.TabMiscellaneous.Controls.Add(Me.CheckAutomticSave)
+        Me.TabMiscellaneous.Controls.Add(Me.CheckAutomaticSave)
         Me.TabMiscellaneous.Location = New System.Drawing.Point(4, 22)
         Me.TabMiscellaneous.Name = "TabMiscellaneous"
         Me.TabMiscellaneous.Size = New System.Drawing.Size(376, 222)
@@ -154,13 +154,13 @@ Partial Class FormPreference
         Me.NumericUpDownUsedFile.Size = New System.Drawing.Size(56, 20)
         Me.NumericUpDownUsedFile.TabIndex = 2
         '
-        'CheckAutomticSave
+        'CheckAutomaticSave
         '
-        Me.CheckAutomticSave.Location = New System.Drawing.Point(12, 72)
-        Me.CheckAutomticSave.Name = "CheckAutomticSave"
-        Me.CheckAutomticSave.Size = New System.Drawing.Size(350, 20)
-        Me.CheckAutomticSave.TabIndex = 3
-        Me.CheckAutomticSave.Text = "Save the project automatically"
+        Me.CheckAutomaticSave.Location = New System.Drawing.Point(12, 72)
+        Me.CheckAutomaticSave.Name = "CheckAutomaticSave"
+        Me.CheckAutomaticSave.Size = New System.Drawing.Size(350, 20)
+        Me.CheckAutomaticSave.TabIndex = 3
+        Me.CheckAutomaticSave.Text = "Save the project automatically"
         '
         'TabGrid
         '

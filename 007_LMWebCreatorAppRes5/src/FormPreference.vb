@@ -27,17 +27,15 @@ Partial Public Class FormPreference
 
         CheckRecentlyUsedFile.Checked = m_prefs.HistoryActive
         NumericUpDownUsedFile.Text = CStr(m_prefs.HistoryElement)
-        CheckAutomticSave.Checked = m_prefs.AutoSave
+        CheckAutomaticSave.Checked = m_prefs.AutoSave
         CheckGridVisible.Checked = m_prefs.GridVisible
         CheckGridActive.Checked = m_prefs.GridActive
         TextGridW.Text = CStr(m_prefs.GridW)
         TextGridH.Text = CStr(m_prefs.GridH)
 
         ' Set color
-        Dim lCol As New System.Drawing.Color
         ' FromArgb throws if any stored component is outside 0 to 255.
-        lCol = System.Drawing.Color.FromArgb(m_prefs.GridColorR, m_prefs.GridColorG, m_prefs.GridColorB)
-        PanelGridColor.BackColor = lCol
+        PanelGridColor.BackColor = System.Drawing.Color.FromArgb(m_prefs.GridColorR, m_prefs.GridColorG, m_prefs.GridColorB)
 
         TextIE.Text = m_prefs.InternetExplorer
         TextNetscape4.Text = m_prefs.Netscape
@@ -51,10 +49,9 @@ Partial Public Class FormPreference
 
 	Private Sub Button3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button3.Click
 		
-        Dim lNewColor As New System.Drawing.Color
+        Dim lNewColor As Color
         Dim lOldCol As Color
 
-        lNewColor = New Color
         ' Rebuilding the colour from R, G and B drops the alpha, so the chooser always gets an
         ' opaque colour.
         lOldCol = System.Drawing.Color.FromArgb(PanelGridColor.BackColor.R, PanelGridColor.BackColor.G, PanelGridColor.BackColor.B)
@@ -75,13 +72,11 @@ Partial Public Class FormPreference
         End If
 
         'uses short int
-        m_prefs.HistoryActive = (CheckRecentlyUsedFile.Checked << 31) >> 31
+        m_prefs.HistoryActive = CInt(CheckRecentlyUsedFile.Checked)
         m_prefs.HistoryElement = CInt(NumericUpDownUsedFile.Text)
-        ' With Option Strict Off, True converts to -1. Shifting it left then right by 31 gives -1,
-        ' and False gives 0, as for HistoryActive above.
-        m_prefs.AutoSave = (CheckAutomticSave.Checked << 31) >> 31
-        m_prefs.GridVisible = (CheckGridVisible.Checked << 31) >> 31
-        m_prefs.GridActive = (CheckGridActive.Checked << 31) >> 31
+        m_prefs.AutoSave = CInt(CheckAutomaticSave.Checked)
+        m_prefs.GridVisible = CInt(CheckGridVisible.Checked)
+        m_prefs.GridActive = CInt(CheckGridActive.Checked)
         m_prefs.GridW = CInt(TextGridW.Text)
         m_prefs.GridH = CInt(TextGridH.Text)
 
@@ -103,7 +98,7 @@ Partial Public Class FormPreference
 
     End Sub
 
-	Private Sub TabHistory_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TabMiscellaneous.Click
+	Private Sub TabMiscellaneous_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles TabMiscellaneous.Click
 		
 	End Sub
 

@@ -50,7 +50,7 @@ Public Class FormProject
         metatag.Keywords = TextKeywords.Text
         ' CInt(True) is -1 in Visual Basic, so a checked box stores -1 and an unchecked one stores
         ' 0.
-        project.LoopSound = CInt(IIf(chkLoop.Checked = True, True, False))
+        project.LoopSound = CInt(chkLoop.Checked)
 
     End Sub
 
