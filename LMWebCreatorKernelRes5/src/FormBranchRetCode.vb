@@ -63,8 +63,8 @@ Public Class FormBranchRetCode
             ' Starts at 1 to skip the default branch at index 0, whose code is never compared.
             For i = 1 To m_colBranches.Count - 1
                 If i <> m_subIndex Then
-                    branch = CType(m_colBranches.Item(i + 1), CLMBranch)
-                    If CType(branch.IDofErrorLevelBranchOnDepExeRetCode, Integer) = CInt(txtRetCode.Text) Then
+                    branch = m_colBranches.Item(i + 1)
+                    If branch.IDofErrorLevelBranchOnDepExeRetCode = CInt(txtRetCode.Text) Then
                         MsgBox(ResMan.GetString("RES_BRANCH_CODE_ALREADY_EXISTS"), MsgBoxStyle.Exclamation Or MsgBoxStyle.OKOnly Or MsgBoxStyle.ApplicationModal, ResMan.GetString("RES_ERROR"))
                         Exit Sub
                     End If
