@@ -55,7 +55,7 @@ Partial Public Class LMTabAction
         Dim fctname As String
         Dim i As Integer
         Dim k As Integer
-        Dim tobji As Object
+        Dim objectIndex As Object
         Dim isize As Object
         Dim ListBitmap() As Integer
         Dim ListRollover() As String
@@ -73,12 +73,12 @@ Partial Public Class LMTabAction
             m_object.RefreshThumnail()
             ' Later activations only refresh the edited object's thumbnail and follow a rename. The
             ' lists are not rebuilt.
-            tobji = m_names.FindStringExact(m_LastObjectName)
+            objectIndex = m_names.FindStringExact(m_LastObjectName)
             isize = cbEAObjects.ItemHeight - 2
             Try
-                m_hbitmaps(tobji) = m_object.GetThumnail(isize, isize)
+                m_hbitmaps(objectIndex) = m_object.GetThumnail(isize, isize)
             Catch
-                m_hbitmaps(tobji) = 0
+                m_hbitmaps(objectIndex) = 0
             End Try
             If m_LastObjectName <> m_object.ObjectName Then
                 RenameObjectNameInTab(m_object.ObjectName)
@@ -396,14 +396,14 @@ Partial Public Class LMTabAction
         Dim fore As Long
         Dim underline As Boolean
         Dim lngFore As Long
-        Dim ch As Integer
+        Dim fnt As Integer
         Dim Iptr As IntPtr
 
         m_tooltip.GetTextColor(lngBack, fore, lngFore, underline)
-        m_tooltip.GetFont(ch)
+        m_tooltip.GetFont(fnt)
 
         Dim util As New LMUtilCOM5.CLMUtil
-        If util.ChooseFontA(Me.Handle, ch, lngBack, fore, lngFore, m_lang, m_slang) Then
+        If util.ChooseFontA(Me.Handle, fnt, lngBack, fore, lngFore, m_lang, m_slang) Then
             m_tooltip.SetTextColor(lngBack, fore, lngFore, underline)
         End If
 
